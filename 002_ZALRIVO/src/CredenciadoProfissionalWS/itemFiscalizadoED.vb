@@ -1,0 +1,891 @@
+Namespace CredenciadoProfissionalWS
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://credenciadoprofissional.caf.teltalix.com/"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class itemFiscalizadoED
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        ''' <summary>
+        ''' Every field below backs exactly one public property, and XmlSerializer reads and writes
+        ''' only through those properties. Each value-type field that maps to an element has a
+        ''' Boolean ...Specified partner. Strings, arrays and dadosSessao have no partner because
+        ''' Nothing already means absent for them.
+        ''' </summary>
+        Private avaliacoesField() As avaliacaoED
+        
+        Private chassiCrdField As String
+        
+        ''' <summary>
+        ''' Short holds only -32768 to 32767, so a larger course code in the incoming XML makes
+        ''' deserialization fail instead of being truncated.
+        ''' </summary>
+        Private codCursoK510CfcField As Short
+        
+        ''' <summary>
+        ''' This starts as False, so a new instance sends no codCursoK510Cfc element until the
+        ''' caller sets this flag to True.
+        ''' </summary>
+        Private codCursoK510CfcFieldSpecified As Boolean
+        
+        Private codIndivCfcField As Integer
+        
+        Private codIndivCfcFieldSpecified As Boolean
+        
+        Private crdCriterioFiscalizacaoField() As criterioFiscalizacaoCrdED
+        
+        Private criterioFiscalizacaoCredenciadoField() As criterioFiscalizacaoCredenciadoED
+        
+        Private criterioFiscalizacaoDenunciaField() As criterioFiscDenunciaED
+        
+        Private dadosSessaoField As sessionED
+        
+        Private descricaoField As String
+        
+        Private docIdentCandCfcField As String
+        
+        Private docIdentExamCfcField As String
+        
+        Private docIdentInstrutorCfcField As String
+        
+        Private docIdentRgIvdField As String
+        
+        Private dtAberturaProcessoField As Date
+        
+        Private dtAberturaProcessoFieldSpecified As Boolean
+        
+        Private dtConclusaoCfcField As Date
+        
+        Private dtConclusaoCfcFieldSpecified As Boolean
+        
+        Private dtFabrFptField As Date
+        
+        Private dtFabrFptFieldSpecified As Boolean
+        
+        Private dtProcessoCrdField As Date
+        
+        Private dtProcessoCrdFieldSpecified As Boolean
+        
+        Private dtProcessoCrvaField As Date
+        
+        Private dtProcessoCrvaFieldSpecified As Boolean
+        
+        Private formRenachKgid161CfcField As String
+        
+        Private fptCriterioFiscalizacaoField() As criterioFiscFptED
+        
+        Private habCriterioFiscalizacaoField() As criterioFiscalizacaoHabED
+        
+        ''' <summary>
+        ''' Despite the name, this is a full Date. With no DataType on its attribute it is written
+        ''' as an xs:dateTime that carries both a date part and a time part.
+        ''' </summary>
+        Private horaCfcField As Date
+        
+        Private horaCfcFieldSpecified As Boolean
+        
+        Private nomeCandidatoCfcField As String
+        
+        Private nomeExaminadorCfcField As String
+        
+        Private nomeInstrutorCfcField As String
+        
+        Private nomeIvdCrvaField As String
+        
+        ''' <summary>
+        ''' Long holds a 64-bit number, so narrowing it to Integer in calling code overflows for
+        ''' values above 2147483647.
+        ''' </summary>
+        Private nroAutorizaKvin245FptField As Long
+        
+        Private nroAutorizaKvin245FptFieldSpecified As Boolean
+        
+        Private nroIntGrupoFiscalizadoField As Integer
+        
+        Private nroIntGrupoFiscalizadoFieldSpecified As Boolean
+        
+        Private nroIntItemFiscalizadoField As Integer
+        
+        Private nroIntItemFiscalizadoFieldSpecified As Boolean
+        
+        Private nroProcessoFptField As Long
+        
+        Private nroProcessoFptFieldSpecified As Boolean
+        
+        Private nroProcessoKvin80CrvaField As Long
+        
+        Private nroProcessoKvin80CrvaFieldSpecified As Boolean
+        
+        Private nroQuilometragemCfcField As Integer
+        
+        Private nroQuilometragemCfcFieldSpecified As Boolean
+        
+        Private nsuKcrd100CrdField As Long
+        
+        Private nsuKcrd100CrdFieldSpecified As Boolean
+        
+        Private placaCfcField As String
+        
+        Private placaCrdField As String
+        
+        Private placaCrvaField As String
+        
+        Private placaFptField As String
+        
+        ''' <summary>
+        ''' SByte holds only -128 to 127, so any status code outside that range cannot be stored
+        ''' here.
+        ''' </summary>
+        Private situacaoKgid161CfcField As SByte
+        
+        Private situacaoKgid161CfcFieldSpecified As Boolean
+        
+        Private ufDocIdentCandCfcField As String
+        
+        Private ufDocIdentExamCfcField As String
+        
+        Private ufDocIdentInstrutorCfcField As String
+        
+        Private ufDocIdentIvdField As String
+        
+        Private veiCriterioFiscalizacaoField() As criterioFiscalizacaoVeiED
+        
+        ''' <summary>
+        ''' This is an unwrapped array: each entry becomes its own "avaliacoes" element directly
+        ''' under this item, with no container element around them. Because IsNullable is True, a
+        ''' Nothing entry inside the array is written as an empty element marked xsi:nil. A Nothing
+        ''' array writes no elements at all.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("avaliacoes", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=0)>  _
+        Public Property avaliacoes() As avaliacaoED()
+            Get
+                ' This returns the stored array itself, so changing its entries alters this record
+                ' without raising PropertyChanged.
+                Return Me.avaliacoesField
+            End Get
+            Set
+                ' The reference is stored as given. Later changes the caller makes through that
+                ' same array therefore show up in this record.
+                Me.avaliacoesField = value
+                ' This fires on every assignment, even when the new value equals the old one. It
+                ' also fires while XmlSerializer fills in a freshly created instance.
+                Me.RaisePropertyChanged("avaliacoes")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Order values run from 0 to 42 with no gaps and fix the element sequence on the wire.
+        ''' XmlSerializer rejects the type if some serialized members carry Order and others do not,
+        ''' so any added property needs one as well. Strings have no IsNullable here. A Nothing
+        ''' string therefore omits the element entirely, while an empty string writes an empty
+        ''' element, and the service sees these two cases differently.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property chassiCrd() As String
+            Get
+                Return Me.chassiCrdField
+            End Get
+            Set
+                Me.chassiCrdField = value
+                ' The name passed to the event must match the property name exactly for bindings
+                ' to react. Because every setter passes a literal, renaming a property means
+                ' renaming its literal too.
+                Me.RaisePropertyChanged("chassiCrd")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property codCursoK510Cfc() As Short
+            Get
+                Return Me.codCursoK510CfcField
+            End Get
+            Set
+                ' Setting the value does not touch codCursoK510CfcSpecified. Both must be set for
+                ' the value to be sent.
+                Me.codCursoK510CfcField = value
+                Me.RaisePropertyChanged("codCursoK510Cfc")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' XmlIgnore keeps the flag itself out of the XML. XmlSerializer still finds it through its
+        ''' name pattern to decide whether codCursoK510Cfc is written, and it sets the flag to True
+        ''' when the element arrives.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codCursoK510CfcSpecified() As Boolean
+            Get
+                Return Me.codCursoK510CfcFieldSpecified
+            End Get
+            Set
+                ' Clearing this flag drops the element from the next request, even though
+                ' codCursoK510Cfc keeps its value.
+                Me.codCursoK510CfcFieldSpecified = value
+                Me.RaisePropertyChanged("codCursoK510CfcSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property codIndivCfc() As Integer
+            Get
+                Return Me.codIndivCfcField
+            End Get
+            Set
+                Me.codIndivCfcField = value
+                Me.RaisePropertyChanged("codIndivCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codIndivCfcSpecified() As Boolean
+            Get
+                Return Me.codIndivCfcFieldSpecified
+            End Get
+            Set
+                Me.codIndivCfcFieldSpecified = value
+                Me.RaisePropertyChanged("codIndivCfcSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' This and the other criteria arrays (criterioFiscalizacaoCredenciado,
+        ''' criterioFiscalizacaoDenuncia, fptCriterioFiscalizacao, habCriterioFiscalizacao,
+        ''' veiCriterioFiscalizacao) follow the same rules as avaliacoes. They are unwrapped
+        ''' repeated elements, nil entries are allowed, a Nothing array is omitted, and the getter
+        ''' hands out the live array.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("crdCriterioFiscalizacao", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=4)>  _
+        Public Property crdCriterioFiscalizacao() As criterioFiscalizacaoCrdED()
+            Get
+                Return Me.crdCriterioFiscalizacaoField
+            End Get
+            Set
+                Me.crdCriterioFiscalizacaoField = value
+                Me.RaisePropertyChanged("crdCriterioFiscalizacao")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("criterioFiscalizacaoCredenciado", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=5)>  _
+        Public Property criterioFiscalizacaoCredenciado() As criterioFiscalizacaoCredenciadoED()
+            Get
+                Return Me.criterioFiscalizacaoCredenciadoField
+            End Get
+            Set
+                Me.criterioFiscalizacaoCredenciadoField = value
+                Me.RaisePropertyChanged("criterioFiscalizacaoCredenciado")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("criterioFiscalizacaoDenuncia", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=6)>  _
+        Public Property criterioFiscalizacaoDenuncia() As criterioFiscDenunciaED()
+            Get
+                Return Me.criterioFiscalizacaoDenunciaField
+            End Get
+            Set
+                Me.criterioFiscalizacaoDenunciaField = value
+                Me.RaisePropertyChanged("criterioFiscalizacaoDenuncia")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' This is a single nested object. Nothing omits the element because IsNullable is not set
+        ''' here. Changes made inside the sessionED do not raise PropertyChanged on this item.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property dadosSessao() As sessionED
+            Get
+                Return Me.dadosSessaoField
+            End Get
+            Set
+                Me.dadosSessaoField = value
+                Me.RaisePropertyChanged("dadosSessao")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=8)>  _
+        Public Property descricao() As String
+            Get
+                Return Me.descricaoField
+            End Get
+            Set
+                Me.descricaoField = value
+                Me.RaisePropertyChanged("descricao")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=9)>  _
+        Public Property docIdentCandCfc() As String
+            Get
+                Return Me.docIdentCandCfcField
+            End Get
+            Set
+                Me.docIdentCandCfcField = value
+                Me.RaisePropertyChanged("docIdentCandCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=10)>  _
+        Public Property docIdentExamCfc() As String
+            Get
+                Return Me.docIdentExamCfcField
+            End Get
+            Set
+                Me.docIdentExamCfcField = value
+                Me.RaisePropertyChanged("docIdentExamCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=11)>  _
+        Public Property docIdentInstrutorCfc() As String
+            Get
+                Return Me.docIdentInstrutorCfcField
+            End Get
+            Set
+                Me.docIdentInstrutorCfcField = value
+                Me.RaisePropertyChanged("docIdentInstrutorCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=12)>  _
+        Public Property docIdentRgIvd() As String
+            Get
+                Return Me.docIdentRgIvdField
+            End Get
+            Set
+                Me.docIdentRgIvdField = value
+                Me.RaisePropertyChanged("docIdentRgIvd")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' When the element is absent, this and every other paired number or date holds its type's
+        ''' default (zero or the default Date). Only the Specified flag, not the value, tells an
+        ''' absent element from a present one.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=13)>  _
+        Public Property dtAberturaProcesso() As Date
+            Get
+                Return Me.dtAberturaProcessoField
+            End Get
+            Set
+                Me.dtAberturaProcessoField = value
+                Me.RaisePropertyChanged("dtAberturaProcesso")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' When a response arrives without dtAberturaProcesso, this stays False and the date keeps
+        ''' its default. Calling code should check this flag before using the date for any
+        ''' comparison or display.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dtAberturaProcessoSpecified() As Boolean
+            Get
+                Return Me.dtAberturaProcessoFieldSpecified
+            End Get
+            Set
+                Me.dtAberturaProcessoFieldSpecified = value
+                Me.RaisePropertyChanged("dtAberturaProcessoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=14)>  _
+        Public Property dtConclusaoCfc() As Date
+            Get
+                Return Me.dtConclusaoCfcField
+            End Get
+            Set
+                Me.dtConclusaoCfcField = value
+                Me.RaisePropertyChanged("dtConclusaoCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dtConclusaoCfcSpecified() As Boolean
+            Get
+                Return Me.dtConclusaoCfcFieldSpecified
+            End Get
+            Set
+                Me.dtConclusaoCfcFieldSpecified = value
+                Me.RaisePropertyChanged("dtConclusaoCfcSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=15)>  _
+        Public Property dtFabrFpt() As Date
+            Get
+                Return Me.dtFabrFptField
+            End Get
+            Set
+                Me.dtFabrFptField = value
+                Me.RaisePropertyChanged("dtFabrFpt")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dtFabrFptSpecified() As Boolean
+            Get
+                Return Me.dtFabrFptFieldSpecified
+            End Get
+            Set
+                Me.dtFabrFptFieldSpecified = value
+                Me.RaisePropertyChanged("dtFabrFptSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=16)>  _
+        Public Property dtProcessoCrd() As Date
+            Get
+                Return Me.dtProcessoCrdField
+            End Get
+            Set
+                Me.dtProcessoCrdField = value
+                Me.RaisePropertyChanged("dtProcessoCrd")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dtProcessoCrdSpecified() As Boolean
+            Get
+                Return Me.dtProcessoCrdFieldSpecified
+            End Get
+            Set
+                Me.dtProcessoCrdFieldSpecified = value
+                Me.RaisePropertyChanged("dtProcessoCrdSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=17)>  _
+        Public Property dtProcessoCrva() As Date
+            Get
+                Return Me.dtProcessoCrvaField
+            End Get
+            Set
+                Me.dtProcessoCrvaField = value
+                Me.RaisePropertyChanged("dtProcessoCrva")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dtProcessoCrvaSpecified() As Boolean
+            Get
+                Return Me.dtProcessoCrvaFieldSpecified
+            End Get
+            Set
+                Me.dtProcessoCrvaFieldSpecified = value
+                Me.RaisePropertyChanged("dtProcessoCrvaSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=18)>  _
+        Public Property formRenachKgid161Cfc() As String
+            Get
+                Return Me.formRenachKgid161CfcField
+            End Get
+            Set
+                Me.formRenachKgid161CfcField = value
+                Me.RaisePropertyChanged("formRenachKgid161Cfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("fptCriterioFiscalizacao", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=19)>  _
+        Public Property fptCriterioFiscalizacao() As criterioFiscFptED()
+            Get
+                Return Me.fptCriterioFiscalizacaoField
+            End Get
+            Set
+                Me.fptCriterioFiscalizacaoField = value
+                Me.RaisePropertyChanged("fptCriterioFiscalizacao")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("habCriterioFiscalizacao", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=20)>  _
+        Public Property habCriterioFiscalizacao() As criterioFiscalizacaoHabED()
+            Get
+                Return Me.habCriterioFiscalizacaoField
+            End Get
+            Set
+                Me.habCriterioFiscalizacaoField = value
+                Me.RaisePropertyChanged("habCriterioFiscalizacao")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' As with the other dates, horaCfc is sent only when horaCfcSpecified is True. Assigning
+        ''' the time alone leaves it off the request.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=21)>  _
+        Public Property horaCfc() As Date
+            Get
+                Return Me.horaCfcField
+            End Get
+            Set
+                Me.horaCfcField = value
+                Me.RaisePropertyChanged("horaCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property horaCfcSpecified() As Boolean
+            Get
+                Return Me.horaCfcFieldSpecified
+            End Get
+            Set
+                Me.horaCfcFieldSpecified = value
+                Me.RaisePropertyChanged("horaCfcSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=22)>  _
+        Public Property nomeCandidatoCfc() As String
+            Get
+                Return Me.nomeCandidatoCfcField
+            End Get
+            Set
+                Me.nomeCandidatoCfcField = value
+                Me.RaisePropertyChanged("nomeCandidatoCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=23)>  _
+        Public Property nomeExaminadorCfc() As String
+            Get
+                Return Me.nomeExaminadorCfcField
+            End Get
+            Set
+                Me.nomeExaminadorCfcField = value
+                Me.RaisePropertyChanged("nomeExaminadorCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=24)>  _
+        Public Property nomeInstrutorCfc() As String
+            Get
+                Return Me.nomeInstrutorCfcField
+            End Get
+            Set
+                Me.nomeInstrutorCfcField = value
+                Me.RaisePropertyChanged("nomeInstrutorCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=25)>  _
+        Public Property nomeIvdCrva() As String
+            Get
+                Return Me.nomeIvdCrvaField
+            End Get
+            Set
+                Me.nomeIvdCrvaField = value
+                Me.RaisePropertyChanged("nomeIvdCrva")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=26)>  _
+        Public Property nroAutorizaKvin245Fpt() As Long
+            Get
+                Return Me.nroAutorizaKvin245FptField
+            End Get
+            Set
+                Me.nroAutorizaKvin245FptField = value
+                Me.RaisePropertyChanged("nroAutorizaKvin245Fpt")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroAutorizaKvin245FptSpecified() As Boolean
+            Get
+                Return Me.nroAutorizaKvin245FptFieldSpecified
+            End Get
+            Set
+                Me.nroAutorizaKvin245FptFieldSpecified = value
+                Me.RaisePropertyChanged("nroAutorizaKvin245FptSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' nroIntGrupoFiscalizado and nroIntItemFiscalizado both follow the same rule: set the
+        ''' matching Specified flag to True, or the value is not sent.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=27)>  _
+        Public Property nroIntGrupoFiscalizado() As Integer
+            Get
+                Return Me.nroIntGrupoFiscalizadoField
+            End Get
+            Set
+                Me.nroIntGrupoFiscalizadoField = value
+                Me.RaisePropertyChanged("nroIntGrupoFiscalizado")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroIntGrupoFiscalizadoSpecified() As Boolean
+            Get
+                Return Me.nroIntGrupoFiscalizadoFieldSpecified
+            End Get
+            Set
+                Me.nroIntGrupoFiscalizadoFieldSpecified = value
+                Me.RaisePropertyChanged("nroIntGrupoFiscalizadoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=28)>  _
+        Public Property nroIntItemFiscalizado() As Integer
+            Get
+                Return Me.nroIntItemFiscalizadoField
+            End Get
+            Set
+                Me.nroIntItemFiscalizadoField = value
+                Me.RaisePropertyChanged("nroIntItemFiscalizado")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroIntItemFiscalizadoSpecified() As Boolean
+            Get
+                Return Me.nroIntItemFiscalizadoFieldSpecified
+            End Get
+            Set
+                Me.nroIntItemFiscalizadoFieldSpecified = value
+                Me.RaisePropertyChanged("nroIntItemFiscalizadoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=29)>  _
+        Public Property nroProcessoFpt() As Long
+            Get
+                Return Me.nroProcessoFptField
+            End Get
+            Set
+                Me.nroProcessoFptField = value
+                Me.RaisePropertyChanged("nroProcessoFpt")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroProcessoFptSpecified() As Boolean
+            Get
+                Return Me.nroProcessoFptFieldSpecified
+            End Get
+            Set
+                Me.nroProcessoFptFieldSpecified = value
+                Me.RaisePropertyChanged("nroProcessoFptSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=30)>  _
+        Public Property nroProcessoKvin80Crva() As Long
+            Get
+                Return Me.nroProcessoKvin80CrvaField
+            End Get
+            Set
+                Me.nroProcessoKvin80CrvaField = value
+                Me.RaisePropertyChanged("nroProcessoKvin80Crva")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroProcessoKvin80CrvaSpecified() As Boolean
+            Get
+                Return Me.nroProcessoKvin80CrvaFieldSpecified
+            End Get
+            Set
+                Me.nroProcessoKvin80CrvaFieldSpecified = value
+                Me.RaisePropertyChanged("nroProcessoKvin80CrvaSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=31)>  _
+        Public Property nroQuilometragemCfc() As Integer
+            Get
+                Return Me.nroQuilometragemCfcField
+            End Get
+            Set
+                Me.nroQuilometragemCfcField = value
+                Me.RaisePropertyChanged("nroQuilometragemCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroQuilometragemCfcSpecified() As Boolean
+            Get
+                Return Me.nroQuilometragemCfcFieldSpecified
+            End Get
+            Set
+                Me.nroQuilometragemCfcFieldSpecified = value
+                Me.RaisePropertyChanged("nroQuilometragemCfcSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Like the other Long members, nsuKcrd100Crd has a Specified partner. A value of zero sent
+        ''' with the flag True differs on the wire from an omitted element.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=32)>  _
+        Public Property nsuKcrd100Crd() As Long
+            Get
+                Return Me.nsuKcrd100CrdField
+            End Get
+            Set
+                Me.nsuKcrd100CrdField = value
+                Me.RaisePropertyChanged("nsuKcrd100Crd")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nsuKcrd100CrdSpecified() As Boolean
+            Get
+                Return Me.nsuKcrd100CrdFieldSpecified
+            End Get
+            Set
+                Me.nsuKcrd100CrdFieldSpecified = value
+                Me.RaisePropertyChanged("nsuKcrd100CrdSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=33)>  _
+        Public Property placaCfc() As String
+            Get
+                Return Me.placaCfcField
+            End Get
+            Set
+                Me.placaCfcField = value
+                Me.RaisePropertyChanged("placaCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=34)>  _
+        Public Property placaCrd() As String
+            Get
+                Return Me.placaCrdField
+            End Get
+            Set
+                Me.placaCrdField = value
+                Me.RaisePropertyChanged("placaCrd")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=35)>  _
+        Public Property placaCrva() As String
+            Get
+                Return Me.placaCrvaField
+            End Get
+            Set
+                Me.placaCrvaField = value
+                Me.RaisePropertyChanged("placaCrva")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=36)>  _
+        Public Property placaFpt() As String
+            Get
+                Return Me.placaFptField
+            End Get
+            Set
+                Me.placaFptField = value
+                Me.RaisePropertyChanged("placaFpt")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' When the element is absent, the status value stays zero. Check
+        ''' situacaoKgid161CfcSpecified before treating zero as a real status.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=37)>  _
+        Public Property situacaoKgid161Cfc() As SByte
+            Get
+                Return Me.situacaoKgid161CfcField
+            End Get
+            Set
+                Me.situacaoKgid161CfcField = value
+                Me.RaisePropertyChanged("situacaoKgid161Cfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property situacaoKgid161CfcSpecified() As Boolean
+            Get
+                Return Me.situacaoKgid161CfcFieldSpecified
+            End Get
+            Set
+                Me.situacaoKgid161CfcFieldSpecified = value
+                Me.RaisePropertyChanged("situacaoKgid161CfcSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=38)>  _
+        Public Property ufDocIdentCandCfc() As String
+            Get
+                Return Me.ufDocIdentCandCfcField
+            End Get
+            Set
+                Me.ufDocIdentCandCfcField = value
+                Me.RaisePropertyChanged("ufDocIdentCandCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=39)>  _
+        Public Property ufDocIdentExamCfc() As String
+            Get
+                Return Me.ufDocIdentExamCfcField
+            End Get
+            Set
+                Me.ufDocIdentExamCfcField = value
+                Me.RaisePropertyChanged("ufDocIdentExamCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=40)>  _
+        Public Property ufDocIdentInstrutorCfc() As String
+            Get
+                Return Me.ufDocIdentInstrutorCfcField
+            End Get
+            Set
+                Me.ufDocIdentInstrutorCfcField = value
+                Me.RaisePropertyChanged("ufDocIdentInstrutorCfc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=41)>  _
+        Public Property ufDocIdentIvd() As String
+            Get
+                Return Me.ufDocIdentIvdField
+            End Get
+            Set
+                Me.ufDocIdentIvdField = value
+                Me.RaisePropertyChanged("ufDocIdentIvd")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("veiCriterioFiscalizacao", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=42)>  _
+        Public Property veiCriterioFiscalizacao() As criterioFiscalizacaoVeiED()
+            Get
+                Return Me.veiCriterioFiscalizacaoField
+            End Get
+            Set
+                Me.veiCriterioFiscalizacaoField = value
+                Me.RaisePropertyChanged("veiCriterioFiscalizacao")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The event's signature matches INotifyPropertyChanged, so Windows Forms data binding can
+        ''' listen for changes to any property of this item.
+        ''' </summary>
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        ''' <summary>
+        ''' This is Protected so a subclass, or another file of this partial class, can raise the
+        ''' event for a value it derives.
+        ''' </summary>
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            ' RaiseEvent does nothing when no handler is attached. Handlers run synchronously on
+            ' the setter's thread. An exception thrown by a handler comes out of the property
+            ' setter after the field has already been changed.
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+    
+End Namespace

@@ -1,0 +1,1 @@
+' Stand-in for the library PRInfraStr, which can't be had here (see README).

@@ -36,13 +36,22 @@ Namespace SngContratoWS
     Public Enum statusContratoEnum
         
         <System.Xml.Serialization.XmlEnumAttribute("1")>  _
-        Item1
+        AGUARDA_PAG
         
         <System.Xml.Serialization.XmlEnumAttribute("2")>  _
-        Item2
+        AGUARDA_REG
         
         <System.Xml.Serialization.XmlEnumAttribute("3")>  _
-        Item3
+        REGISTRADO
+    End Enum
+    
+    ''' <summary>
+    ''' Codes of contratoED.tpRestr (an Integer on the wire): 1, 2 and 3, as the screens read them.
+    ''' </summary>
+    Public Enum tipoRestricaoEnum
+        ARREND_MERCANTIL = 1
+        RES_DOMINIO = 2
+        ALIE_FIDUC = 3
     End Enum
     
 End Namespace

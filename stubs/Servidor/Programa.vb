@@ -154,9 +154,9 @@ Public Class ServidorSoap
         el.Add(filhos.OrderBy(Function(f) If(chave.ContainsKey(f.Name.LocalName), chave(f.Name.LocalName).Item1, Integer.MaxValue)))
     End Sub
 
-    ''' <summary>The records of type T in the data file: its elements named nome, at any depth.</summary>
-    Public Shared Function Registros(Of T)(dados As XElement, nome As String) As List(Of T)
-        Return dados.Descendants(nome).Select(Function(e) Le(Of T)(e)).ToList()
+    ''' <summary>The records of type T in a section of the data file (sng, caf): its elements named nome.</summary>
+    Public Shared Function Registros(Of T)(dados As XElement, secao As String, nome As String) As List(Of T)
+        Return dados.Elements(secao).Elements(nome).Select(Function(e) Le(Of T)(e)).ToList()
     End Function
 
     ''' <summary>The page inicio..inicio+tamanho of a list (tamanho 0: to the end).</summary>

@@ -10,8 +10,8 @@ Friend Module Sng
     Private ReadOnly PtBr As New Globalization.CultureInfo("pt-BR")
 
     Sub Registra(s As ServidorSoap, dados As XElement)
-        mContratos = ServidorSoap.Registros(Of Ctr.contratoED)(dados, "contratoED")
-        mHistoricos = ServidorSoap.Registros(Of Hist.historicoContratoED)(dados, "historicoContratoED")
+        mContratos = ServidorSoap.Registros(Of Ctr.contratoED)(dados, "sng", "contratoED")
+        mHistoricos = ServidorSoap.Registros(Of Hist.historicoContratoED)(dados, "sng", "historicoContratoED")
         s.Operacao("sng/Contrato/lista", AddressOf ListaContratos)
         s.Operacao("sng/Contrato/consulta", Function(op) {Contrato(CLng(ServidorSoap.Texto(op, "nroIntContrato")))})
         s.Operacao("sng/Contrato/altera", AddressOf Altera)

@@ -1,1 +1,0 @@
-' Stand-in for the library PRD1LibC, which can't be had here (see README).

@@ -394,7 +394,7 @@ Public Class prLista
 
     Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
         MyBase.OnLayout(e)
-        Dim topo As Integer = If(TemCriterios, AlturaCriterio, 0)
+        Dim topo As Integer = If(TemCriterios, AlturaCriterio + 10, 0)
         Dim xLateral As Integer = Width - If(BotoesLaterais, 80, 0)
         Dim base As Integer = Height - If(BarraStatus, 22, 0)
         lblStatus.SetBounds(3, base, Math.Max(0, Width - 6), 20)

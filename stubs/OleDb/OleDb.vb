@@ -47,14 +47,16 @@ Namespace System.Data.OleDb
                 ' Unnamed, so Mono.Data.Sqlite binds them to the ? marks in order.
                 cmd.Parameters.Add(New SqliteParameter() With {.Value = If(p.Value, DBNull.Value)})
             Next
-            Return New OleDbDataReader(cmd.ExecuteReader())
+            Return New OleDbDataReader(cmd, cmd.ExecuteReader())
         End Function
     End Class
 
     Public Class OleDbDataReader
+        Private ReadOnly comando As SqliteCommand
         Private ReadOnly leitor As SqliteDataReader
 
-        Friend Sub New(leitor As SqliteDataReader)
+        Friend Sub New(comando As SqliteCommand, leitor As SqliteDataReader)
+            Me.comando = comando
             Me.leitor = leitor
         End Sub
 
@@ -76,6 +78,7 @@ Namespace System.Data.OleDb
 
         Public Sub Close()
             leitor.Close()
+            comando.Dispose()
         End Sub
     End Class
 

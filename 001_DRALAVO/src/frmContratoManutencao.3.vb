@@ -107,7 +107,7 @@ Partial Public Class frmContratoManutencao
             prEnderecoAgente.SetLabels()
             'Informações de devedor 
             txtNomeDevedor.Text = contrato.nomeFin
-            txtDDDAgente.Text = contrato.dddFin
+            txtDDDDevedor.Text = contrato.dddFin
             txtTelefoneDevedor.Text = contrato.telefoneFin
             prDocumentoDevedor.Text = contrato.cpfCnpjFin
             prEndDevedor.getEndereco.Endereco = contrato.enderecoFinED.logradouro
@@ -207,7 +207,7 @@ Partial Public Class frmContratoManutencao
             prEnderecoAgente.SetLabels()
             'Informações de devedor 
             txtNomeDevedor.Text = contrato.nomeFin
-            txtDDDAgente.Text = contrato.dddFin
+            txtDDDDevedor.Text = contrato.dddFin
             txtTelefoneDevedor.Text = contrato.telefoneFin
             prDocumentoDevedor.Text = contrato.cpfCnpjFin
             prEndDevedor.getEndereco.Endereco = contrato.enderecoFinED.logradouro

@@ -12,6 +12,7 @@ Public Class frmPrincipal
         Me.MainMenuStrip = mnuPrincipal
         mnuPrincipal.Items.Add(mnuTelas)
         Me.Controls.Add(mnuPrincipal)
+        AddItem("Consulta registro de contrato", Sub() PRInfraStr.Util.FunGen.ShowForm(New frmContratoConsultaRegistro()))
     End Sub
 
     ''' <summary>Adds one item to the menu; each handler creates the real screen.</summary>

@@ -630,13 +630,14 @@ Namespace Controls
                 lblContador.Text = Caixa.Text.Length & " de " & Caixa.MaxLength
             End Sub
 
+            ' The base constructor lays the control out before this class's fields exist.
             Protected Overrides Function AlturaEntrada() As Integer
-                Return If(lblContador.Visible, Height - 18, Height)
+                Return If(lblContador IsNot Nothing AndAlso lblContador.Visible, Height - 18, Height)
             End Function
 
             Protected Overrides Sub OnLayout(e As LayoutEventArgs)
                 MyBase.OnLayout(e)
-                lblContador.SetBounds(CInt(LeftControl), Height - 16, Math.Max(Width - CInt(LeftControl), 5), 16)
+                If lblContador IsNot Nothing Then lblContador.SetBounds(CInt(LeftControl), Height - 16, Math.Max(Width - CInt(LeftControl), 5), 16)
             End Sub
 
         End Class

@@ -155,7 +155,7 @@ Public Class frmContratoHistorico
         Try
             If bSelecEnabled Then oItSelec = dtgHistoricoRegistro.ItemEDSelecionado
 
-            Me.dtgHistoricoRegistro.getItemMenu("mnuPRLObjDetalhes").Enabled = bSelecEnabled
+            Me.dtgHistoricoRegistro.getItemMenu("mnuPRLObjDetalhes").Enabled = Me.dtgHistoricoRegistro.getItemMenu("mnuPRLObjDetalhes").PossuiPermissao And bSelecEnabled
 
             ' Reissue needs permission, a selected row and operation "R". "And" does not
             ' short-circuit, so oItSelec.tpOperacao is read even with no selection. That is why

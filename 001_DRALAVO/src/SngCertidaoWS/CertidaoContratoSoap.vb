@@ -15,7 +15,7 @@ Namespace SngCertidaoWS
     Public Interface CertidaoContratoSoap
         
         ''' <summary>
-        ''' An empty Action sends no SOAPAction value, and ReplyAction "*" accepts a reply with any
+        ''' An empty Action sends the header SOAPAction: "", and ReplyAction "*" accepts a reply with any
         ''' action. XmlSerializerFormat makes the XML serialization attributes on the message types
         ''' decide the wire format.
         ''' </summary>

@@ -216,7 +216,7 @@ Namespace SngContratoWS
         Private dthTransAtuField As String
         
         ''' <summary>
-        ''' An enum value is written as its member name. Reading a status name that
+        ''' An enum value is written as its XmlEnum value ("1", "2", "3"). Reading a value that
         ''' statusContratoEnum does not define makes deserialization of the whole contract fail. The
         ''' default is the enum's zero member. It is sent only while statusSpecified is True.
         ''' </summary>

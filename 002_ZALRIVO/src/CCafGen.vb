@@ -88,12 +88,14 @@ Public Module CCafGen
 
 #Region "Serviços"
     ''' <summary>
-    ''' Binding único de todos os serviços do CAF (SOAP 1.1 sobre HTTP).
+    ''' Binding único de todos os serviços do CAF (SOAP 1.1 sobre HTTP). Os clientes nunca são fechados,
+    ''' então cada chamada fecha a sua conexão (sem keep-alive) para não esgotar as conexões ao servidor.
     ''' </summary>
     Public Function GetBind() As Binding
-        Dim oBind As New BasicHttpBinding
-        oBind.MaxReceivedMessageSize = 16 * 1024 * 1024
-        Return oBind
+        Dim oHttp As New HttpTransportBindingElement
+        oHttp.KeepAliveEnabled = False
+        oHttp.MaxReceivedMessageSize = 16 * 1024 * 1024
+        Return New CustomBinding(New TextMessageEncodingBindingElement(MessageVersion.Soap11, Text.Encoding.UTF8), oHttp)
     End Function
 
     ''' <summary>

@@ -1,0 +1,286 @@
+Imports ZALRIVO
+Imports System.Reflection
+
+''' <summary>ZALRIVO's screens from the program's start (issue 7), on the stand-in CAF services and the CAF database.</summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class TestesCafTelas
+    Private mServidor As Servidor.ServidorSoap
+    Private mArquivo As String
+
+    Private Shared Function Hist(nro As Integer, seq As Integer, destino As Integer, item As String) As String
+        Return "<historicoFiscalizacao><nroIntFiscalizacao>" & nro & "</nroIntFiscalizacao><anoCodFisc>2009</anoCodFisc><seqCodFisc>" & seq &
+               "</seqCodFisc><codGddTipoFiscalizacao>1</codGddTipoFiscalizacao><codGddTipoDestino>" & destino & "</codGddTipoDestino>" &
+               "<dthAbertura>2009-05-04T00:00:00</dthAbertura><descricaoItemFiscalizado>" & item & "</descricaoItemFiscalizado>" &
+               "<descricaoNomeGrupo>GRUPO</descricaoNomeGrupo><descricaoCriterio>CRITERIO</descricaoCriterio><descricaoAvaliacao>Regular</descricaoAvaliacao>" &
+               "<descricao>texto</descricao></historicoFiscalizacao>"
+    End Function
+
+    <OneTimeSetUp>
+    Public Sub SobeServidor()
+        Dim muitos As New Text.StringBuilder
+        For i = 1 To 55
+            muitos.Append("<credenciadoED><k200CodCliente>CFC" & (100 + i) & "</k200CodCliente><k200NomeAbrev>CFC NUMERO " & i &
+                          "</k200NomeAbrev><k200CodMunic>4304606</k200CodMunic><k200TpCreden>1</k200TpCreden><k200Situacao>1</k200Situacao></credenciadoED>")
+        Next
+        Dim pen = "<cafPenalidades><cafPenalidadeDescricao>{0}</cafPenalidadeDescricao><k228SamdTrans>20090310</k228SamdTrans><k228HmsTrans>93000</k228HmsTrans>" &
+                  "<k228SamdImposic>20090301</k228SamdImposic><k228ValorMulta>0</k228ValorMulta><cafPenalidadeTextoKgid260>motivo</cafPenalidadeTextoKgid260></cafPenalidades>"
+        mArquivo = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(mArquivo, "<dados><caf>" & muitos.ToString() &
+            "<credenciadoED><k200CodCliente>CFC001</k200CodCliente><k200NomeAbrev>AUTO ESCOLA CENTRAL</k200NomeAbrev><k200CodMunic>4314902</k200CodMunic>" &
+            "<k200TpCreden>1</k200TpCreden><k200Situacao>1</k200Situacao><k200IndRestric>1</k200IndRestric>" & String.Format(pen, "ADVERTENCIA") & "</credenciadoED>" &
+            "<credenciadoED><k200CodCliente>CFC002</k200CodCliente><k200NomeAbrev>AUTO ESCOLA BOM CAMINHO</k200NomeAbrev><k200CodMunic>4305108</k200CodMunic>" &
+            "<k200TpCreden>1</k200TpCreden><k200Situacao>1</k200Situacao></credenciadoED>" &
+            "<credenciadoED><k200CodCliente>CRVA010</k200CodCliente><k200NomeAbrev>CRVA CANOAS</k200NomeAbrev><k200CodMunic>4304606</k200CodMunic>" &
+            "<k200TpCreden>5</k200TpCreden><k200Situacao>2</k200Situacao></credenciadoED>" &
+            "<credenciadoProfissionalED><k205Nome>CARLOS PEREIRA</k205Nome><k205DocIdent>1234567890</k205DocIdent><k205UfDocIdent>RS</k205UfDocIdent>" &
+            "<k205NroCpf>12345678909</k205NroCpf><k205CodMunic>4314902</k205CodMunic><tpCreden>14</tpCreden><status>1</status>" & String.Format(pen, "MULTA") & "</credenciadoProfissionalED>" &
+            "<credenciadoProfissionalED><k205Nome>CARLA DIAS</k205Nome><k205DocIdent>555</k205DocIdent><k205UfDocIdent>SC</k205UfDocIdent>" &
+            "<k205NroCpf>11144477735</k205NroCpf><k205CodMunic>4305108</k205CodMunic><tpCreden>2</tpCreden><status>1</status></credenciadoProfissionalED>" &
+            "<fiscalED><nroIntFiscal>1</nroIntFiscal><nomeFiscal>PAULO ROCHA</nomeFiscal></fiscalED>" &
+            "<fiscalED><nroIntFiscal>2</nroIntFiscal><nomeFiscal>BEATRIZ COSTA</nomeFiscal><afastamentoFiscalList><nroIntFiscal>2</nroIntFiscal>" &
+            "<dthInicio>2009-01-01T00:00:00</dthInicio></afastamentoFiscalList></fiscalED>" &
+            "<fiscalED><nroIntFiscal>3</nroIntFiscal><nomeFiscal>ANDRE MOURA</nomeFiscal></fiscalED>" &
+            "<equipeED><nroIntEquipe>1</nroIntEquipe><equipeFiscal><nroIntEquipe>1</nroIntEquipe><nroIntFiscal>3</nroIntFiscal>" &
+            "<dthInicioVigencia>2009-01-01T00:00:00</dthInicioVigencia></equipeFiscal></equipeED>" &
+            "<fiscalizacaoED><nroIntFiscalizacao>10</nroIntFiscalizacao><codClienteKgid200>CFC001</codClienteKgid200><codGddSituacaoFiscaliz>2</codGddSituacaoFiscaliz>" &
+            Hist(10, 1, 1, "SALA DE AULA") & "</fiscalizacaoED>" &
+            "<fiscalizacaoED><nroIntFiscalizacao>11</nroIntFiscalizacao><codClienteKgid200>CFC001</codClienteKgid200><codGddSituacaoFiscaliz>3</codGddSituacaoFiscaliz>" &
+            Hist(11, 7, 1, "EXTINTOR") & Hist(11, 7, 2, "VEICULO") & Hist(11, 7, 3, "DOCUMENTO") & "</fiscalizacaoED>" &
+            "<fiscalizacaoED><nroIntFiscalizacao>12</nroIntFiscalizacao><docIdentKgid205>1234567890</docIdentKgid205><ufDocIdentKgid205>RS</ufDocIdentKgid205>" &
+            "<tpProfisKgid206>14</tpProfisKgid206><codGddSituacaoFiscaliz>1</codGddSituacaoFiscaliz></fiscalizacaoED>" &
+            "<dadosCredenciadoED><nroIntDadosCredenciado>100</nroIntDadosCredenciado><nroIntFiscalizacao>11</nroIntFiscalizacao>" &
+            "<listaPenalidadeED><descricao>SUSPENSAO</descricao><samdTransKgid228>20091112</samdTransKgid228><hmsTransKgid228>140000</hmsTransKgid228>" &
+            "<samdImposicKgid228>20091110</samdImposicKgid228><valorMultaKgid228d>0</valorMultaKgid228d><samdEncvincKgid228>20091201</samdEncvincKgid228>" &
+            "<samdValidKgid228d>20091231</samdValidKgid228d><textoKgid260>Suspensão</textoKgid260></listaPenalidadeED></dadosCredenciadoED>" &
+            "</caf></dados>")
+        mServidor = Servidor.ServidorSoap.Start(New Uri(Configuration.ConfigurationManager.AppSettings("CAF")).Port, mArquivo)
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub DesceServidor()
+        mServidor.Stop()
+        IO.File.Delete(mArquivo)
+    End Sub
+
+    <SetUp>
+    Public Sub Prepara()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        BancoCafTeste.Recria("INSERT INTO DOMINIO VALUES ('TIPO_FISCALIZACAO', 1, 'Rotina')")
+    End Sub
+
+    <TearDown>
+    Public Sub Restaura()
+        CCafGen.psUsuario = Configuration.ConfigurationManager.AppSettings("Usuario")
+    End Sub
+
+    Private Shared Function C(Of T As Control)(pai As Control, nome As String) As T
+        Return CType(pai.Controls.Find(nome, True)(0), T)
+    End Function
+
+    Private Shared Function Botao(lista As Control, texto As String) As Button
+        Return lista.Controls.OfType(Of Button)().First(Function(b) b.Text = texto)
+    End Function
+
+    Private Shared Function Grade(tela As Control) As DataGridView
+        Return C(Of PRD1LibNET.prLista)(tela, "prLista").Controls.OfType(Of DataGridView)().First()
+    End Function
+
+    ''' <summary>"Localizar" on the list, returning the messages it shows.</summary>
+    Private Shared Function Localiza(tela As Control) As List(Of String)
+        Return Mensagens.Capturar(Sub() Botao(C(Of Control)(tela, "prLista"), "Localizar").PerformClick())
+    End Function
+
+    Private Shared Function Coluna(tela As Control, nome As String) As String()
+        Return Grade(tela).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(nome).Value)).ToArray()
+    End Function
+
+    ''' <summary>Opens the search as the program does (CarregaForm, a modal dialog), runs the steps in it once it shows,
+    ''' and returns what CarregaForm returned.</summary>
+    Private Shared Function Pesquisa(carga As Func(Of frmPesquisaCredenciado, FiscalizacaoWS.fiscalizacaoED), passos As Action(Of frmPesquisaCredenciado)) As FiscalizacaoWS.fiscalizacaoED
+        Dim tela As New frmPesquisaCredenciado
+        Dim erro As Exception = Nothing
+        Dim relogio As New Timer With {.Interval = 100}
+        AddHandler relogio.Tick, Sub()
+                                     If Not tela.Visible Then Return
+                                     relogio.Stop()
+                                     Try
+                                         passos(tela)
+                                     Catch ex As Exception
+                                         erro = ex
+                                     End Try
+                                     If tela.Visible Then tela.Close()
+                                 End Sub
+        relogio.Start()
+        Try
+            Dim r = carga(tela)
+            If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
+            Return r
+        Finally
+            relogio.Dispose()
+            tela.Dispose()
+        End Try
+    End Function
+
+    <Test>
+    Public Sub PesquisaCredenciadoEmpresasPorCadaCriterioEMais()
+        Pesquisa(Function(t) t.CarregaForm(frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+            Sub(tela)
+                Assert.That(Localiza(tela), [Is].EqualTo({"É obrigatório informar no mínimo um critério de pesquisa"}))
+                Dim tipo = C(Of PRD1LibNET.prCombo)(tela, "prTipoCredenciado")
+                Assert.That(tipo.IndexOf("14"), [Is].EqualTo(-1))
+                tipo.SelectedIndex = tipo.IndexOf("1")
+                Localiza(tela)
+                Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(50))
+                Assert.That(Botao(C(Of Control)(tela, "prLista"), "Mais").Enabled, [Is].True)
+                Botao(C(Of Control)(tela, "prLista"), "Mais").PerformClick()
+                Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(57))
+                Assert.That(Botao(C(Of Control)(tela, "prLista"), "Mais").Enabled, [Is].False)
+                tipo.SelectedIndex = -1
+                C(Of ComboBox)(tela, "cmbMunicipioC").SelectedValue = 4314902
+                Localiza(tela)
+                Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CFC001 - AUTO ESCOLA CENTRAL"}))
+                Assert.That(Coluna(tela, "Municipio"), [Is].EqualTo({"PORTO ALEGRE"}))
+                C(Of ComboBox)(tela, "cmbMunicipioC").SelectedIndex = -1
+                C(Of Control)(tela, "txtNomeFantasia").Text = "auto escola b"
+                Localiza(tela)
+                Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CFC002 - AUTO ESCOLA BOM CAMINHO"}))
+                C(Of Control)(tela, "txtNomeFantasia").Text = ""
+                C(Of Control)(tela, "txtCodCreden").Text = "crva010"
+                Assert.That(Localiza(tela), [Is].EqualTo({"Nenhum registro encontrado"}))
+            End Sub)
+    End Sub
+
+    <Test>
+    Public Sub PesquisaCredenciadoTransacaoEscolheABuscaEOkDevolveOEscolhido()
+        Dim ed = Pesquisa(Function(t) t.CarregaForm("CONSHIST", frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+            Sub(tela)
+                Assert.That(C(Of TabControl)(tela, "TabPesquisa").TabPages.Count, [Is].EqualTo(1))
+                C(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
+                Localiza(tela)
+                Grade(tela).Rows(0).Selected = True
+                Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()
+            End Sub)
+        Assert.That(ed.credenciadoED.k200CodCliente, [Is].EqualTo("CRVA010"))
+        ed = Pesquisa(Function(t) t.CarregaForm("CONS-PROC-ADM", frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+            Sub(tela)
+                C(Of Control)(tela, "txtNomeFantasia").Text = "AUTO ESCOLA"
+                Localiza(tela)
+                Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(1))
+                Grade(tela).Rows(0).Selected = True
+                GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grade(tela), {New DataGridViewCellEventArgs(0, 0)})
+            End Sub)
+        Assert.That(ed.credenciadoED.k200NomeAbrev, [Is].EqualTo("AUTO ESCOLA CENTRAL"))
+        ed = Pesquisa(Function(t) t.CarregaForm("", frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+            Sub(tela)
+                Assert.That(Mensagens.Capturar(Sub() Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()), [Is].EqualTo({"Selecione um credenciado."}))
+                C(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
+                Assert.That(Localiza(tela), [Is].EqualTo({"Nenhum registro encontrado"}))
+            End Sub)
+        Assert.That(ed, [Is].Null)
+    End Sub
+
+    <Test>
+    Public Sub PesquisaCredenciadoProfissionais()
+        Dim ed = Pesquisa(Function(t) t.CarregaForm(frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+            Sub(tela)
+                C(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
+                Dim cpf = C(Of MaskedTextBox)(tela, "txtCPF"), ident = C(Of Control)(tela, "txtIdentidade"), uf = C(Of PRD1LibNET.prUF)(tela, "cmbUF")
+                cpf.Text = "12345678900"
+                Assert.That(Localiza(tela), [Is].EqualTo({"CPF inválido."}))
+                cpf.Text = "12345678909"
+                Localiza(tela)
+                Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CARLOS PEREIRA"}))
+                Assert.That(Coluna(tela, "Atividade"), [Is].EqualTo({"Despachante de Trânsito"}))
+                Assert.That(Coluna(tela, "Municipio"), [Is].EqualTo({"PORTO ALEGRE"}))
+                cpf.Text = ""
+                ident.Text = "555"
+                Assert.That(Localiza(tela), [Is].EqualTo({"Informe a UF quando o nº da identidade for informado."}))
+                uf.SelectedIndex = uf.IndexOf("SC")
+                Localiza(tela)
+                Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CARLA DIAS"}))
+                ident.Text = ""
+                Assert.That(Localiza(tela), [Is].EqualTo({"Informe o nº da identidade quando a UF for informada."}))
+                uf.SelectedIndex = -1
+                C(Of ComboBox)(tela, "cmbMunicipioP").SelectedValue = 4305108
+                Localiza(tela)
+                Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CARLA DIAS"}))
+                C(Of ComboBox)(tela, "cmbMunicipioP").SelectedIndex = -1
+                C(Of Control)(tela, "txtNome").Text = "carl"
+                Localiza(tela)
+                Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CARLA DIAS", "CARLOS PEREIRA"}))
+                Grade(tela).ClearSelection()
+                Grade(tela).Rows(1).Selected = True
+                Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()
+            End Sub)
+        Assert.That(ed.credenciadoProfissionalED.k205Nome, [Is].EqualTo("CARLOS PEREIRA"))
+        Pesquisa(Function(t) t.CarregaForm(frmPesquisaCredenciado.enTipoPesquisaProfissional.enSomenteDespachante),
+            Sub(tela)
+                C(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
+                C(Of Control)(tela, "txtNome").Text = "carl"
+                Localiza(tela)
+                Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CARLOS PEREIRA"}))
+            End Sub)
+    End Sub
+
+    Private Shared Function Textos(c As Control) As String
+        Return c.Text & "|" & String.Join("|", c.Controls.Cast(Of Control).Select(Function(f) Textos(f)))
+    End Function
+
+    Private Shared Function Penalidades(historico As Control) As String
+        Return String.Join(";", C(Of DataGridView)(historico, "dgvPenalidades").Rows.Cast(Of DataGridViewRow).
+                           Select(Function(r) r.Cells("tipoPenalidade").Value & " " & r.Cells("dataHora").Value))
+    End Function
+
+    <Test>
+    Public Sub FiscalizacaoMostraDestinosPenalidadesEHistorico()
+        Using janela As New DRALAVO.frmPrincipal()
+            Dim host = janela.AbreFiscalizacao(11)
+            Dim detalhes = host.Controls(0).Controls.OfType(Of frmDetalhesDestinoFisc).First()
+            Dim historico = host.Controls(0).Controls.OfType(Of frmHistoricoOnline).First()
+            Dim d = Textos(detalhes)
+            Assert.That(d, Does.Contain("2009/000007").And.Contain("Rotina").And.Contain("PENDÊNCIAS").And.Contain("APONTAMENTOS").And.Contain("INFRAÇÕES"))
+            Assert.That(d, Does.Contain("EXTINTOR").And.Contain("VEICULO").And.Contain("DOCUMENTO").And.Not.Contain("SALA DE AULA"))
+            Assert.That(Penalidades(historico), [Is].EqualTo("SUSPENSAO 12/11/2009 14:00:00"))
+            Dim h = Textos(historico)
+            Assert.That(h, Does.Contain("2009/000001").And.Contain("SALA DE AULA").And.Not.Contain("EXTINTOR"))
+            Assert.That(Penalidades(janela.AbreFiscalizacao(10).Controls(0).Controls.OfType(Of frmHistoricoOnline).First()), [Is].EqualTo("ADVERTENCIA 10/03/2009 09:30:00"))
+            Assert.That(Penalidades(janela.AbreFiscalizacao(12).Controls(0).Controls.OfType(Of frmHistoricoOnline).First()), [Is].EqualTo("MULTA 10/03/2009 09:30:00"))
+        End Using
+    End Sub
+
+    Private Shared Function Abre(janela As DRALAVO.frmPrincipal, item As String) As Form
+        janela.Show()
+        janela.MainMenuStrip.Items.OfType(Of ToolStripMenuItem).First().DropDownItems.Cast(Of ToolStripItem).First(Function(i) i.Text = item).PerformClick()
+        Return janela.MdiChildren.Last()
+    End Function
+
+    <Test>
+    Public Sub SelecionaFiscalConectadoListaOsFiscaisDoServico()
+        Using janela As New DRALAVO.frmPrincipal()
+            Dim sel = Abre(janela, "Fiscal").Controls.OfType(Of prSelecionaFiscal).First()
+            Dim nomes = Function() sel.cmbFiscal1.Items.Cast(Of FiscalWS.fiscalED).Select(Function(f) f.nomeFiscal).ToArray()
+            Assert.That(nomes(), [Is].EqualTo({"ANDRE MOURA", "BEATRIZ COSTA", "PAULO ROCHA"}))
+            sel.ListarSomenteDisponiveis = True
+            Assert.That(nomes(), [Is].EqualTo({"ANDRE MOURA", "PAULO ROCHA"}))
+            sel.ListarSomenteDisponiveisEquipe = True
+            Assert.That(nomes(), [Is].EqualTo({"BEATRIZ COSTA", "PAULO ROCHA"}))
+            sel.PrimeiraLinhaEmBranco = True
+            Assert.That(nomes(), [Is].EqualTo({"", "BEATRIZ COSTA", "PAULO ROCHA"}))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub TipoDeCredenciadoListaOsSeteTiposEAvisaAMudanca()
+        Using janela As New DRALAVO.frmPrincipal()
+            Dim tipo = Abre(janela, "Tipo de credenciado").Controls.OfType(Of prTipoCredenciado).First()
+            Assert.That(tipo.cmbTipoCredenciado.Items.Cast(Of TipoCredenciadoED).Select(Function(t) t.CodigoTpCredenciado), [Is].EqualTo({0, 1, 5, 10, 20, 14, 24}))
+            Dim avisos = 0
+            AddHandler tipo.ComboTextChange, Sub(s, e) avisos += 1
+            tipo.cmbTipoCredenciado.SelectedIndex = 3
+            ' Mono's DropDownList combo raises no TextChanged on a new selection: raised here as .NET does.
+            GetType(ComboBox).GetMethod("OnTextChanged", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tipo.cmbTipoCredenciado, {EventArgs.Empty})
+            Assert.That(avisos, [Is].EqualTo(1))
+        End Using
+    End Sub
+
+End Class

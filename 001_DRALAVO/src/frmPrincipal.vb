@@ -12,6 +12,7 @@ Public Class frmPrincipal
         Me.MainMenuStrip = mnuPrincipal
         mnuPrincipal.Items.Add(mnuTelas)
         Me.Controls.Add(mnuPrincipal)
+        AddItem("Consulta registro de contrato", Sub() PRInfraStr.Util.FunGen.ShowForm(New frmContratoConsultaRegistro()))
         AddItem("Pesquisa credenciado", AddressOf PesquisaCredenciado)
         AddItem("Fiscalização", Sub()
                                     Dim nro As Integer = CInt(Val(InputBox("Número da fiscalização:", "Fiscalização")))

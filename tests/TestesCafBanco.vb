@@ -79,6 +79,9 @@ Public Class TestesCafBanco
         CCafGen.psUsuario = ""
         Assert.That(Nomes(New FiscalRN().BuscaFiscaisDaFiscalizacao(500)), [Is].EqualTo("ANA SOUZA,CARLA SOUZA"))
         Assert.That(New FiscalRN().BuscaFiscaisDaFiscalizacao(501), [Is].Empty)
+        CCafGen.psUsuario = "usuario"
+        BancoCafTeste.Recria("DROP TABLE CAFEQUIPEFISCAL")
+        Assert.That(Assert.Catch(Sub() Call New FiscalRN().BuscaFiscaisDaFiscalizacao(500)).Message, Does.Contain("CAFEQUIPEFISCAL"))
     End Sub
 
     <Test>

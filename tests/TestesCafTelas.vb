@@ -140,6 +140,7 @@ Public Class TestesCafTelas
                 Localiza(tela)
                 Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CFC001 - AUTO ESCOLA CENTRAL"}))
                 Assert.That(Coluna(tela, "Municipio"), [Is].EqualTo({"PORTO ALEGRE"}))
+                Assert.That(Coluna(tela, "Situacao"), [Is].EqualTo({"Credenciado"}))
                 C(Of ComboBox)(tela, "cmbMunicipioC").SelectedIndex = -1
                 C(Of Control)(tela, "txtNomeFantasia").Text = "auto escola b"
                 Localiza(tela)

@@ -239,7 +239,7 @@ Public Class FiscalBD
             Catch ex As Exception
                 Throw(ex)
             Finally
-                oRs.CloseRSet
+                If Not oRs Is Nothing Then oRs.CloseRSet
             End Try
         Else
             Dim dataReader As OleDbDataReader

@@ -47,37 +47,47 @@ Public Class ServidorSoap
             Catch
                 Exit While
             End Try
-            Dim status = 200
-            Dim corpo As XElement
-            Try
-                Dim pedido = XDocument.Load(ctx.Request.InputStream)
-                Dim op = pedido.Root.Element(XName.Get("Body", Soap)).Elements().First()
-                Dim chave = ctx.Request.Url.AbsolutePath.Trim("/"c) & "/" & op.Name.LocalName
-                If Not mOperacoes.ContainsKey(chave) Then Throw New InvalidOperationException("Operação desconhecida: " & chave)
-                Dim retornos As IEnumerable(Of Object)
-                SyncLock mOperacoes
-                    retornos = mOperacoes(chave)(op).ToList()
-                End SyncLock
-                corpo = New XElement(XName.Get(op.Name.LocalName & "Response", op.Name.NamespaceName),
-                                     retornos.Select(Function(r) Elemento(r, "return")))
-            Catch ex As Exception
-                status = 500
-                Dim erro = If(TypeOf ex Is Reflection.TargetInvocationException, ex.InnerException, ex)
-                corpo = New XElement(XName.Get("Fault", Soap),
-                                     New XElement("faultcode", "s:Server"), New XElement("faultstring", erro.Message))
-            End Try
-            Dim envelope As New XElement(XName.Get("Envelope", Soap), New XAttribute(XNamespace.Xmlns + "s", Soap),
-                                         New XElement(XName.Get("Body", Soap), corpo))
-            Dim bytes = New Text.UTF8Encoding(False).GetBytes(envelope.ToString(SaveOptions.DisableFormatting))
-            Try
-                ctx.Response.StatusCode = status
-                ctx.Response.ContentType = "text/xml; charset=utf-8"
-                ctx.Response.ContentLength64 = bytes.Length
-                ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
-                ctx.Response.Close()
-            Catch
-            End Try
+            Dim t As New Threading.Thread(Sub() Responde(ctx)) With {.IsBackground = True}
+            t.Start()
         End While
+    End Sub
+
+    ''' <summary>Answers one request (each on its own thread; the operations themselves run one at a time).</summary>
+    Private Sub Responde(ctx As HttpListenerContext)
+        Dim status = 200
+        Dim corpo As XElement
+        Try
+            Dim pedido As XDocument
+            Using leitor As New IO.StreamReader(ctx.Request.InputStream, Text.Encoding.UTF8)
+                pedido = XDocument.Parse(leitor.ReadToEnd())
+            End Using
+            Dim op = pedido.Root.Element(XName.Get("Body", Soap)).Elements().First()
+            Dim chave = ctx.Request.Url.AbsolutePath.Trim("/"c) & "/" & op.Name.LocalName
+            If Not mOperacoes.ContainsKey(chave) Then Throw New InvalidOperationException("Operação desconhecida: " & chave)
+            Dim retornos As IEnumerable(Of Object)
+            SyncLock mOperacoes
+                retornos = mOperacoes(chave)(op).ToList()
+            End SyncLock
+            corpo = New XElement(XName.Get(op.Name.LocalName & "Response", op.Name.NamespaceName),
+                                 retornos.Select(Function(r) Elemento(r, "return")))
+        Catch ex As Exception
+            status = 500
+            Dim erro = If(TypeOf ex Is Reflection.TargetInvocationException, ex.InnerException, ex)
+            corpo = New XElement(XName.Get("Fault", Soap),
+                                 New XElement("faultcode", "s:Server"), New XElement("faultstring", erro.Message))
+        End Try
+        Dim envelope As New XElement(XName.Get("Envelope", Soap), New XAttribute(XNamespace.Xmlns + "s", Soap),
+                                     New XElement(XName.Get("Body", Soap), corpo))
+        Dim bytes = New Text.UTF8Encoding(False).GetBytes(envelope.ToString(SaveOptions.DisableFormatting))
+        Try
+            ctx.Response.StatusCode = status
+            ctx.Response.KeepAlive = False
+            ctx.Response.ContentType = "text/xml; charset=utf-8"
+            ctx.Response.ContentLength64 = bytes.Length
+            ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+            ctx.Response.Close()
+        Catch
+        End Try
     End Sub
 
     Private Shared ReadOnly mSerializadores As New Dictionary(Of String, XmlSerializer)

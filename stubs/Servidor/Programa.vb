@@ -9,11 +9,11 @@ Module Programa
     End Sub
 End Module
 
-''' <summary>The HTTP side: SOAP envelope in and out, dispatch on the service of the address and the body's root
+''' <summary>The HTTP side (HTTP/1.1 POST on a TcpListener, one request per connection): SOAP envelope in and out, dispatch on the service of the address and the body's root
 ''' element, a SOAP Fault for every error. The systems (Sng, Caf) register their operations.</summary>
 Public Class ServidorSoap
     Public Const Soap As String = "http://schemas.xmlsoap.org/soap/envelope/"
-    Private ReadOnly mOuvinte As New HttpListener
+    Private mOuvinte As Sockets.TcpListener
     ''' <summary>"sng/Contrato/lista" -> the operation: takes the request's wrapper element, gives the values of its
     ''' "return" elements.</summary>
     Private ReadOnly mOperacoes As New Dictionary(Of String, Func(Of XElement, IEnumerable(Of Object)))(StringComparer.OrdinalIgnoreCase)
@@ -23,7 +23,7 @@ Public Class ServidorSoap
         Dim dados = XElement.Load(arquivo)
         Sng.Registra(s, dados)
         Caf.Registra(s, dados)
-        s.mOuvinte.Prefixes.Add("http://127.0.0.1:" & porta & "/")
+        s.mOuvinte = New Sockets.TcpListener(IPAddress.Loopback, porta)
         s.mOuvinte.Start()
         Dim t As New Threading.Thread(AddressOf s.Atende) With {.IsBackground = True}
         t.Start()
@@ -32,7 +32,6 @@ Public Class ServidorSoap
 
     Public Sub [Stop]()
         mOuvinte.Stop()
-        mOuvinte.Close()
     End Sub
 
     Friend Sub Operacao(caminho As String, acao As Func(Of XElement, IEnumerable(Of Object)))
@@ -40,55 +39,77 @@ Public Class ServidorSoap
     End Sub
 
     Private Sub Atende()
-        While mOuvinte.IsListening
-            Dim ctx As HttpListenerContext
+        While True
+            Dim cliente As Sockets.TcpClient
             Try
-                ctx = mOuvinte.GetContext()
+                cliente = mOuvinte.AcceptTcpClient()
             Catch
                 Exit While
             End Try
-            Dim t As New Threading.Thread(Sub() Responde(ctx)) With {.IsBackground = True}
+            Dim t As New Threading.Thread(Sub() Responde(cliente)) With {.IsBackground = True}
             t.Start()
         End While
     End Sub
 
-    ''' <summary>Answers one request (each on its own thread; the operations themselves run one at a time).</summary>
-    Private Sub Responde(ctx As HttpListenerContext)
-        Dim status = 200
-        Dim corpo As XElement
-        Try
-            Dim pedido As XDocument
-            Using leitor As New IO.StreamReader(ctx.Request.InputStream, Text.Encoding.UTF8)
-                pedido = XDocument.Parse(leitor.ReadToEnd())
-            End Using
-            Dim op = pedido.Root.Element(XName.Get("Body", Soap)).Elements().First()
-            Dim chave = ctx.Request.Url.AbsolutePath.Trim("/"c) & "/" & op.Name.LocalName
-            If Not mOperacoes.ContainsKey(chave) Then Throw New InvalidOperationException("Operação desconhecida: " & chave)
-            Dim retornos As IEnumerable(Of Object)
-            SyncLock mOperacoes
-                retornos = mOperacoes(chave)(op).ToList()
-            End SyncLock
-            corpo = New XElement(XName.Get(op.Name.LocalName & "Response", op.Name.NamespaceName),
-                                 retornos.Select(Function(r) Elemento(r, "return")))
-        Catch ex As Exception
-            status = 500
-            Dim erro = If(TypeOf ex Is Reflection.TargetInvocationException, ex.InnerException, ex)
-            corpo = New XElement(XName.Get("Fault", Soap),
-                                 New XElement("faultcode", "s:Server"), New XElement("faultstring", erro.Message))
-        End Try
-        Dim envelope As New XElement(XName.Get("Envelope", Soap), New XAttribute(XNamespace.Xmlns + "s", Soap),
-                                     New XElement(XName.Get("Body", Soap), corpo))
-        Dim bytes = New Text.UTF8Encoding(False).GetBytes(envelope.ToString(SaveOptions.DisableFormatting))
-        Try
-            ctx.Response.StatusCode = status
-            ctx.Response.KeepAlive = False
-            ctx.Response.ContentType = "text/xml; charset=utf-8"
-            ctx.Response.ContentLength64 = bytes.Length
-            ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
-            ctx.Response.Close()
-        Catch
-        End Try
+    ''' <summary>Answers one HTTP POST on its own connection, then closes it (the operations run one at a time).</summary>
+    Private Sub Responde(cliente As Sockets.TcpClient)
+        Using cliente
+            Dim fluxo = cliente.GetStream()
+            Dim caminho = "", tamanho = 0
+            Dim linha = LeLinha(fluxo)
+            If linha.Split(" "c).Length > 1 Then caminho = linha.Split(" "c)(1)
+            Do
+                linha = LeLinha(fluxo)
+                If linha.StartsWith("Content-Length:", StringComparison.OrdinalIgnoreCase) Then tamanho = CInt(linha.Substring(15).Trim())
+            Loop While linha <> ""
+            Dim pedido(tamanho - 1) As Byte
+            Dim lidos = 0
+            While lidos < tamanho
+                Dim n = fluxo.Read(pedido, lidos, tamanho - lidos)
+                If n = 0 Then Exit While
+                lidos += n
+            End While
+            Dim status = "200 OK"
+            Dim corpo As XElement
+            Try
+                Dim op = XDocument.Load(New IO.MemoryStream(pedido, 0, lidos)).Root.Element(XName.Get("Body", Soap)).Elements().First()
+                Dim chave = caminho.Split("?"c)(0).Trim("/"c) & "/" & op.Name.LocalName
+                If Not mOperacoes.ContainsKey(chave) Then Throw New InvalidOperationException("Operação desconhecida: " & chave)
+                Dim retornos As IEnumerable(Of Object)
+                SyncLock mOperacoes
+                    retornos = mOperacoes(chave)(op).ToList()
+                End SyncLock
+                corpo = New XElement(XName.Get(op.Name.LocalName & "Response", op.Name.NamespaceName),
+                                     retornos.Select(Function(r) Elemento(r, "return")))
+            Catch ex As Exception
+                status = "500 Internal Server Error"
+                Dim erro = If(TypeOf ex Is Reflection.TargetInvocationException, ex.InnerException, ex)
+                corpo = New XElement(XName.Get("Fault", Soap),
+                                     New XElement("faultcode", "s:Server"), New XElement("faultstring", erro.Message))
+            End Try
+            Dim envelope As New XElement(XName.Get("Envelope", Soap), New XAttribute(XNamespace.Xmlns + "s", Soap),
+                                         New XElement(XName.Get("Body", Soap), corpo))
+            Dim bytes = New Text.UTF8Encoding(False).GetBytes(envelope.ToString(SaveOptions.DisableFormatting))
+            Dim cabecalho = Text.Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Type: text/xml; charset=utf-8" & vbCrLf &
+                                                         "Content-Length: " & bytes.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+            Try
+                fluxo.Write(cabecalho, 0, cabecalho.Length)
+                fluxo.Write(bytes, 0, bytes.Length)
+            Catch
+            End Try
+        End Using
     End Sub
+
+    ''' <summary>One header line (ASCII, without its CRLF; "" at the blank line or at the end of the stream).</summary>
+    Private Shared Function LeLinha(fluxo As IO.Stream) As String
+        Dim linha As New Text.StringBuilder
+        Do
+            Dim b = fluxo.ReadByte()
+            If b < 0 OrElse b = 10 Then Exit Do
+            If b <> 13 Then linha.Append(ChrW(b))
+        Loop
+        Return linha.ToString()
+    End Function
 
     Private Shared ReadOnly mSerializadores As New Dictionary(Of String, XmlSerializer)
 

@@ -249,6 +249,15 @@ Public Class TestesCafTelas
         End Using
     End Sub
 
+    <Test>
+    Public Sub ChamadaSemUsuarioConectadoEhRecusada()
+        CCafGen.psUsuario = ""
+        Using janela As New DRALAVO.frmPrincipal()
+            Dim ex = Assert.Throws(Of ServiceModel.FaultException)(Sub() janela.AbreFiscalizacao(11))
+            Assert.That(ex.Message, [Is].EqualTo("Usuário não conectado."))
+        End Using
+    End Sub
+
     Private Shared Function Abre(janela As DRALAVO.frmPrincipal, item As String) As Form
         janela.Show()
         janela.MainMenuStrip.Items.OfType(Of ToolStripMenuItem).First().DropDownItems.Cast(Of ToolStripItem).First(Function(i) i.Text = item).PerformClick()

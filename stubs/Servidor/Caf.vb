@@ -11,6 +11,7 @@ Friend Module Caf
     Private mFiscalizacoes As List(Of ZALRIVO.FiscalizacaoWS.fiscalizacaoED)
 
     Sub Registra(s As ServidorSoap, dados As XElement)
+        Dim registra As Action(Of String, Func(Of XElement, IEnumerable(Of Object))) = Sub(c, f) s.Operacao(c, ComSessao(f))
         mCredenciados = ServidorSoap.Registros(Of ZALRIVO.CredenciadoWS.credenciadoED)(dados, "caf", "credenciadoED")
         mProfissionais = ServidorSoap.Registros(Of ZALRIVO.CredenciadoProfissionalWS.credenciadoProfissionalED)(dados, "caf", "credenciadoProfissionalED")
         mDadosCredenciados = ServidorSoap.Registros(Of ZALRIVO.DadosCredenciadoWS.dadosCredenciadoED)(dados, "caf", "dadosCredenciadoED")
@@ -18,19 +19,30 @@ Friend Module Caf
         mEquipes = ServidorSoap.Registros(Of ZALRIVO.FiscalWS.equipeED)(dados, "caf", "equipeED")
         mFiscalizacoes = ServidorSoap.Registros(Of ZALRIVO.FiscalizacaoWS.fiscalizacaoED)(dados, "caf", "fiscalizacaoED")
         ' k200Situacao 1: accredited now; k200IndRestric 1: under an administrative process.
-        s.Operacao("caf/Credenciado/listaPesquisaCredenciado", Function(op) Credenciados(op, Function(c) c.k200Situacao = 1))
-        s.Operacao("caf/Credenciado/listaPesquisaCredenciadoHistorico", Function(op) Credenciados(op, Function(c) True))
-        s.Operacao("caf/Credenciado/listaPesquisaCredenciadoProcessoAdministrativo", Function(op) Credenciados(op, Function(c) c.k200IndRestric = 1))
-        s.Operacao("caf/CredenciadoProfissional/listaPesquisaCredenciadoProfissional", AddressOf Profissionais)
-        s.Operacao("caf/DadosCredenciado/lista", AddressOf ListaDadosCredenciado)
-        s.Operacao("caf/DadosCredenciado/consulta", AddressOf ConsultaDadosCredenciado)
-        s.Operacao("caf/Profissional/listaPenalidadesCredenciado", AddressOf PenalidadesCredenciado)
-        s.Operacao("caf/Profissional/listaPenalidadesCredenciadoProfissional", AddressOf PenalidadesProfissional)
-        s.Operacao("caf/Fiscal/lista", Function(op) Fiscais(op, Function(f) True))
-        s.Operacao("caf/Fiscal/listaFiscaisDisponiveis", Function(op) Fiscais(op, AddressOf SemAfastamento))
-        s.Operacao("caf/Fiscal/listaFiscaisDisponiveisParaEquipe", Function(op) Fiscais(op, AddressOf SemEquipe))
-        s.Operacao("caf/Fiscalizacao/consulta", AddressOf ConsultaFiscalizacao)
+        registra("caf/Credenciado/listaPesquisaCredenciado", Function(op) Credenciados(op, Function(c) c.k200Situacao = 1))
+        registra("caf/Credenciado/listaPesquisaCredenciadoHistorico", Function(op) Credenciados(op, Function(c) True))
+        registra("caf/Credenciado/listaPesquisaCredenciadoProcessoAdministrativo", Function(op) Credenciados(op, Function(c) c.k200IndRestric = 1))
+        registra("caf/CredenciadoProfissional/listaPesquisaCredenciadoProfissional", AddressOf Profissionais)
+        registra("caf/DadosCredenciado/lista", AddressOf ListaDadosCredenciado)
+        registra("caf/DadosCredenciado/consulta", AddressOf ConsultaDadosCredenciado)
+        registra("caf/Profissional/listaPenalidadesCredenciado", AddressOf PenalidadesCredenciado)
+        registra("caf/Profissional/listaPenalidadesCredenciadoProfissional", AddressOf PenalidadesProfissional)
+        registra("caf/Fiscal/lista", Function(op) Fiscais(op, Function(f) True))
+        registra("caf/Fiscal/listaFiscaisDisponiveis", Function(op) Fiscais(op, AddressOf SemAfastamento))
+        registra("caf/Fiscal/listaFiscaisDisponiveisParaEquipe", Function(op) Fiscais(op, AddressOf SemEquipe))
+        registra("caf/Fiscalizacao/consulta", AddressOf ConsultaFiscalizacao)
     End Sub
+
+    ''' <summary>A CAF operation answers only a call that carries the signed-in user: the SOAP header Usuario that
+    ''' CCafGen.gSubSetaDadosSessao attaches.</summary>
+    Private Function ComSessao(acao As Func(Of XElement, IEnumerable(Of Object))) As Func(Of XElement, IEnumerable(Of Object))
+        Return Function(op)
+                   Dim cabecalho = op.Parent.Parent.Element(XName.Get("Header", ServidorSoap.Soap))
+                   Dim usuario = If(cabecalho Is Nothing, Nothing, cabecalho.Elements().FirstOrDefault(Function(e) e.Name.LocalName = "Usuario"))
+                   If usuario Is Nothing OrElse usuario.Value = "" Then Throw New UnauthorizedAccessException("Usuário não conectado.")
+                   Return acao(op)
+               End Function
+    End Function
 
     Private Function Igual(a As String, b As String) As Boolean
         Return String.Equals(If(a, "").Trim(), If(b, "").Trim(), StringComparison.OrdinalIgnoreCase)

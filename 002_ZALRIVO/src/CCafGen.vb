@@ -88,14 +88,12 @@ Public Module CCafGen
 
 #Region "Serviços"
     ''' <summary>
-    ''' Binding único de todos os serviços do CAF (SOAP 1.1 sobre HTTP). Os clientes nunca são fechados,
-    ''' então cada chamada fecha a sua conexão (sem keep-alive) para não esgotar as conexões ao servidor.
+    ''' Binding único de todos os serviços do CAF (SOAP 1.1 sobre HTTP).
     ''' </summary>
     Public Function GetBind() As Binding
-        Dim oHttp As New HttpTransportBindingElement
-        oHttp.KeepAliveEnabled = False
-        oHttp.MaxReceivedMessageSize = 16 * 1024 * 1024
-        Return New CustomBinding(New TextMessageEncodingBindingElement(MessageVersion.Soap11, Text.Encoding.UTF8), oHttp)
+        Dim oBind As New BasicHttpBinding
+        oBind.MaxReceivedMessageSize = 16 * 1024 * 1024
+        Return oBind
     End Function
 
     ''' <summary>

@@ -55,13 +55,16 @@ Public Class ServidorSoap
     Private Sub Responde(cliente As Sockets.TcpClient)
         Using cliente
             Dim fluxo = cliente.GetStream()
-            Dim caminho = "", tamanho = 0
+            Dim caminho = "", tamanho = 0, continuar = False
             Dim linha = LeLinha(fluxo)
             If linha.Split(" "c).Length > 1 Then caminho = linha.Split(" "c)(1)
             Do
                 linha = LeLinha(fluxo)
                 If linha.StartsWith("Content-Length:", StringComparison.OrdinalIgnoreCase) Then tamanho = CInt(linha.Substring(15).Trim())
+                If linha.Equals("Expect: 100-continue", StringComparison.OrdinalIgnoreCase) Then continuar = True
             Loop While linha <> ""
+            ' The client asks leave to send the body (the WCF client does on every call): give it.
+            If continuar Then fluxo.Write(Text.Encoding.ASCII.GetBytes("HTTP/1.1 100 Continue" & vbCrLf & vbCrLf), 0, 25)
             Dim pedido(tamanho - 1) As Byte
             Dim lidos = 0
             While lidos < tamanho

@@ -183,13 +183,14 @@ Public Class TestesContratoSng
     End Function
 
     ''' <summary>Process.Start of a .pdf path: under Mono with no desktop opener it fails with "Access denied", after
-    ''' the file is written; the form shows that error.</summary>
+    ''' the file is written; the form shows that error, and nothing where an opener exists.</summary>
     Private Shared ReadOnly AbrirPdf As String() = {"Access denied"}
 
     <Test>
     Public Sub CertidaoEscreveOPdfEntraNoHistoricoEReemite()
         Dim r = Emitir(Of frmEmissaoCertidao)("AAA1002", "Certidão", "OBS CERTIDAO", "Certidao.pdf")
-        Assert.That(r.Item1, [Is].EqualTo({"Observação não informada!"}.Concat(AbrirPdf)))
+        Assert.That(r.Item1(0), [Is].EqualTo("Observação não informada!"))
+        Assert.That(r.Item1.Skip(1), [Is].SubsetOf(AbrirPdf))
         Assert.That(r.Item2, Does.StartWith("%PDF").And.Contains("CERTIDÃO DE REGISTRO DE CONTRATO").And.Contains("OBS CERTIDAO").And.Contains("CTR-2"))
         Dim frm = Consulta()
         Pesquisar(frm, 1, "AAA1002")
@@ -198,14 +199,15 @@ Public Class TestesContratoSng
         Assert.That(Coluna(hist, "colOperacao"), [Is].EqualTo({"Certidão"}))
         Dim caminho = Modulo.PastaTemp() & "Certidao.pdf"
         IO.File.Delete(caminho)
-        Assert.That(Clicar(hist, "Reemitir"), [Is].EqualTo(AbrirPdf))
+        Assert.That(Clicar(hist, "Reemitir"), [Is].SubsetOf(AbrirPdf))
         Assert.That(Text.Encoding.GetEncoding(28591).GetString(IO.File.ReadAllBytes(caminho)), [Is].EqualTo(r.Item2))
     End Sub
 
     <Test>
     Public Sub SumulaEscrevePdfEEntraNoHistorico()
         Dim r = Emitir(Of frmEmissaoSumula)("AAA1003", "Súmula", "OBS SUMULA", "Sumula.pdf")
-        Assert.That(r.Item1, [Is].EqualTo({"Observação não informada!"}.Concat(AbrirPdf)))
+        Assert.That(r.Item1(0), [Is].EqualTo("Observação não informada!"))
+        Assert.That(r.Item1.Skip(1), [Is].SubsetOf(AbrirPdf))
         Assert.That(r.Item2, Does.StartWith("%PDF").And.Contains("SÚMULA DE REGISTRO DE CONTRATO").And.Contains("OBS SUMULA"))
         Dim frm = Consulta()
         Pesquisar(frm, 1, "AAA1003")

@@ -94,14 +94,20 @@ Public Class TestesCafTelas
         Return Grade(tela).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(nome).Value)).ToArray()
     End Function
 
-    ''' <summary>Opens the search as the program does (CarregaForm, a modal dialog), runs the steps in it once it shows,
-    ''' and returns what CarregaForm returned.</summary>
-    Private Shared Function Pesquisa(carga As Func(Of frmPesquisaCredenciado, FiscalizacaoWS.fiscalizacaoED), passos As Action(Of frmPesquisaCredenciado)) As FiscalizacaoWS.fiscalizacaoED
-        Dim tela As New frmPesquisaCredenciado
+    ''' <summary>Clicks the item of the main window's menu.</summary>
+    Private Shared Sub Clica(janela As DRALAVO.frmPrincipal, item As String)
+        janela.Show()
+        janela.MainMenuStrip.Items.OfType(Of ToolStripMenuItem).First().DropDownItems.Cast(Of ToolStripItem).First(Function(i) i.Text = item).PerformClick()
+    End Sub
+
+    ''' <summary>Runs acao, which opens the search as the program does (CarregaForm, a modal dialog), runs the steps in
+    ''' the dialog once it shows, and returns the messages shown after it (the credenciado chosen).</summary>
+    Private Shared Function Pesquisa(acao As Action, passos As Action(Of frmPesquisaCredenciado)) As List(Of String)
         Dim erro As Exception = Nothing
         Dim relogio As New Timer With {.Interval = 100}
         AddHandler relogio.Tick, Sub()
-                                     If Not tela.Visible Then Return
+                                     Dim tela = Application.OpenForms.OfType(Of frmPesquisaCredenciado).FirstOrDefault(Function(t) t.Visible)
+                                     If tela Is Nothing Then Return
                                      relogio.Stop()
                                      Try
                                          passos(tela)
@@ -112,19 +118,27 @@ Public Class TestesCafTelas
                                  End Sub
         relogio.Start()
         Try
-            Dim r = carga(tela)
+            Dim textos = Mensagens.Capturar(acao)
             If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
-            Return r
+            Return textos
         Finally
             relogio.Dispose()
-            tela.Dispose()
         End Try
+    End Function
+
+    ''' <summary>The search of the main window's item.</summary>
+    Private Shared Function Pesquisa(item As String, passos As Action(Of frmPesquisaCredenciado)) As List(Of String)
+        Using janela As New DRALAVO.frmPrincipal()
+            Return Pesquisa(Sub() Clica(janela, item), passos)
+        End Using
     End Function
 
     <Test>
     Public Sub PesquisaCredenciadoEmpresasPorCadaCriterioEMais()
-        Pesquisa(Function(t) t.CarregaForm(frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+        Pesquisa("Pesquisa credenciado",
             Sub(tela)
+                Assert.That(Mensagens.Capturar(Sub() Botao(C(Of Control)(tela, "prLista"), "Mais").PerformClick()), [Is].Empty)
+                Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(0))
                 Assert.That(Localiza(tela), [Is].EqualTo({"É obrigatório informar no mínimo um critério de pesquisa"}))
                 Dim tipo = C(Of PRD1LibNET.prCombo)(tela, "prTipoCredenciado")
                 Assert.That(tipo.IndexOf("14"), [Is].EqualTo(-1))
@@ -153,7 +167,7 @@ Public Class TestesCafTelas
 
     <Test>
     Public Sub PesquisaCredenciadoTransacaoEscolheABuscaEOkDevolveOEscolhido()
-        Dim ed = Pesquisa(Function(t) t.CarregaForm("CONSHIST", frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+        Dim ed = Pesquisa("Pesquisa credenciado em histórico",
             Sub(tela)
                 Assert.That(C(Of TabControl)(tela, "TabPesquisa").TabPages.Count, [Is].EqualTo(1))
                 C(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
@@ -161,8 +175,8 @@ Public Class TestesCafTelas
                 Grade(tela).Rows(0).Selected = True
                 Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()
             End Sub)
-        Assert.That(ed.credenciadoED.k200CodCliente, [Is].EqualTo("CRVA010"))
-        ed = Pesquisa(Function(t) t.CarregaForm("CONS-PROC-ADM", frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+        Assert.That(ed, [Is].EqualTo({"Credenciado: CRVA010 - CRVA CANOAS"}))
+        ed = Pesquisa("Pesquisa credenciado em processo administrativo",
             Sub(tela)
                 C(Of Control)(tela, "txtNomeFantasia").Text = "AUTO ESCOLA"
                 Localiza(tela)
@@ -170,19 +184,19 @@ Public Class TestesCafTelas
                 Grade(tela).Rows(0).Selected = True
                 GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grade(tela), {New DataGridViewCellEventArgs(0, 0)})
             End Sub)
-        Assert.That(ed.credenciadoED.k200NomeAbrev, [Is].EqualTo("AUTO ESCOLA CENTRAL"))
-        ed = Pesquisa(Function(t) t.CarregaForm("", frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+        Assert.That(ed, [Is].EqualTo({"Credenciado: CFC001 - AUTO ESCOLA CENTRAL"}))
+        ed = Pesquisa("Pesquisa credenciado",
             Sub(tela)
                 Assert.That(Mensagens.Capturar(Sub() Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()), [Is].EqualTo({"Selecione um credenciado."}))
                 C(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
                 Assert.That(Localiza(tela), [Is].EqualTo({"Nenhum registro encontrado"}))
             End Sub)
-        Assert.That(ed, [Is].Null)
+        Assert.That(ed, [Is].Empty)
     End Sub
 
     <Test>
     Public Sub PesquisaCredenciadoProfissionais()
-        Dim ed = Pesquisa(Function(t) t.CarregaForm(frmPesquisaCredenciado.enTipoPesquisaProfissional.enTodosProfissionais),
+        Dim ed = Pesquisa("Pesquisa credenciado",
             Sub(tela)
                 C(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
                 Dim cpf = C(Of MaskedTextBox)(tela, "txtCPF"), ident = C(Of Control)(tela, "txtIdentidade"), uf = C(Of PRD1LibNET.prUF)(tela, "cmbUF")
@@ -213,8 +227,8 @@ Public Class TestesCafTelas
                 Grade(tela).Rows(1).Selected = True
                 Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()
             End Sub)
-        Assert.That(ed.credenciadoProfissionalED.k205Nome, [Is].EqualTo("CARLOS PEREIRA"))
-        Pesquisa(Function(t) t.CarregaForm(frmPesquisaCredenciado.enTipoPesquisaProfissional.enSomenteDespachante),
+        Assert.That(ed, [Is].EqualTo({"Credenciado: CARLOS PEREIRA"}))
+        Pesquisa("Pesquisa despachante",
             Sub(tela)
                 C(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
                 C(Of Control)(tela, "txtNome").Text = "carl"
@@ -232,50 +246,82 @@ Public Class TestesCafTelas
                            Select(Function(r) r.Cells("tipoPenalidade").Value & " " & r.Cells("dataHora").Value))
     End Function
 
+    ''' <summary>Telas -> Fiscalização, answering its question with the number; returns the messages shown and the
+    ''' window opened (Nothing when none).</summary>
+    Private Shared Function Fiscalizacao(janela As DRALAVO.frmPrincipal, nro As String, ByRef host As Form) As List(Of String)
+        Dim abertas = janela.MdiChildren.Length
+        Dim relogio As New Timer With {.Interval = 50}
+        AddHandler relogio.Tick, Sub()
+                                     Dim pergunta = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Text = "Fiscalização" AndAlso f.AcceptButton IsNot Nothing)
+                                     If pergunta Is Nothing Then Return
+                                     relogio.Stop()
+                                     pergunta.Controls.OfType(Of TextBox).First().Text = nro
+                                     pergunta.AcceptButton.PerformClick()
+                                 End Sub
+        relogio.Start()
+        Try
+            Dim textos = Mensagens.Capturar(Sub() Clica(janela, "Fiscalização"))
+            host = If(janela.MdiChildren.Length > abertas, janela.MdiChildren.Last(), Nothing)
+            Return textos
+        Finally
+            relogio.Dispose()
+        End Try
+    End Function
+
     <Test>
     Public Sub FiscalizacaoMostraDestinosPenalidadesEHistorico()
         Using janela As New DRALAVO.frmPrincipal()
-            Dim host = janela.AbreFiscalizacao(11)
-            Dim detalhes = host.Controls(0).Controls.OfType(Of frmDetalhesDestinoFisc).First()
-            Dim historico = host.Controls(0).Controls.OfType(Of frmHistoricoOnline).First()
-            Dim d = Textos(detalhes)
+            Dim host As Form = Nothing
+            Dim abre = Function(nro As String)
+                           Assert.That(Fiscalizacao(janela, nro, host), [Is].Empty)
+                           Return host.Controls(0).Controls.OfType(Of frmHistoricoOnline).First()
+                       End Function
+            Dim historico = abre("11")
+            Assert.That(host.Text, [Is].EqualTo("Fiscalização 11"))
+            Dim d = Textos(host.Controls(0).Controls.OfType(Of frmDetalhesDestinoFisc).First())
             Assert.That(d, Does.Contain("2009/000007").And.Contain("Rotina").And.Contain("PENDÊNCIAS").And.Contain("APONTAMENTOS").And.Contain("INFRAÇÕES"))
             Assert.That(d, Does.Contain("EXTINTOR").And.Contain("VEICULO").And.Contain("DOCUMENTO").And.Not.Contain("SALA DE AULA"))
             Assert.That(Penalidades(historico), [Is].EqualTo("SUSPENSAO 12/11/2009 14:00:00"))
             Dim h = Textos(historico)
             Assert.That(h, Does.Contain("2009/000001").And.Contain("SALA DE AULA").And.Not.Contain("EXTINTOR"))
-            Assert.That(Penalidades(janela.AbreFiscalizacao(10).Controls(0).Controls.OfType(Of frmHistoricoOnline).First()), [Is].EqualTo("ADVERTENCIA 10/03/2009 09:30:00"))
-            Assert.That(Penalidades(janela.AbreFiscalizacao(12).Controls(0).Controls.OfType(Of frmHistoricoOnline).First()), [Is].EqualTo("MULTA 10/03/2009 09:30:00"))
+            Assert.That(Penalidades(abre("10")), [Is].EqualTo("ADVERTENCIA 10/03/2009 09:30:00"))
+            Assert.That(Penalidades(abre("12")), [Is].EqualTo("MULTA 10/03/2009 09:30:00"))
         End Using
     End Sub
 
     <Test>
-    Public Sub ChamadaSemUsuarioConectadoEhRecusada()
+    Public Sub FiscalizacaoInexistenteAvisaEOProgramaSegue()
+        Using janela As New DRALAVO.frmPrincipal()
+            Dim host As Form = Nothing
+            Assert.That(Fiscalizacao(janela, "999", host), [Is].EqualTo({"Fiscalização não encontrada."}))
+            Assert.That(host, [Is].Null)
+            Fiscalizacao(janela, "11", host)
+            Assert.That(host.Text, [Is].EqualTo("Fiscalização 11"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ChamadaSemUsuarioConectadoEhRecusadaEOProgramaSegue()
         CCafGen.psUsuario = ""
         Using janela As New DRALAVO.frmPrincipal()
-            Dim ex = Assert.Throws(Of ServiceModel.FaultException)(Sub() janela.AbreFiscalizacao(11))
-            Assert.That(ex.Message, [Is].EqualTo("Usuário não conectado."))
+            Dim host As Form = Nothing
+            Assert.That(Fiscalizacao(janela, "11", host), [Is].EqualTo({"Usuário não conectado."}))
+            Assert.That(host, [Is].Null)
         End Using
     End Sub
 
     Private Shared Function Abre(janela As DRALAVO.frmPrincipal, item As String) As Form
-        janela.Show()
-        janela.MainMenuStrip.Items.OfType(Of ToolStripMenuItem).First().DropDownItems.Cast(Of ToolStripItem).First(Function(i) i.Text = item).PerformClick()
+        Clica(janela, item)
         Return janela.MdiChildren.Last()
     End Function
 
     <Test>
     Public Sub SelecionaFiscalConectadoListaOsFiscaisDoServico()
         Using janela As New DRALAVO.frmPrincipal()
-            Dim sel = Abre(janela, "Fiscal").Controls.OfType(Of prSelecionaFiscal).First()
-            Dim nomes = Function() sel.cmbFiscal1.Items.Cast(Of FiscalWS.fiscalED).Select(Function(f) f.nomeFiscal).ToArray()
-            Assert.That(nomes(), [Is].EqualTo({"ANDRE MOURA", "BEATRIZ COSTA", "PAULO ROCHA"}))
-            sel.ListarSomenteDisponiveis = True
-            Assert.That(nomes(), [Is].EqualTo({"ANDRE MOURA", "PAULO ROCHA"}))
-            sel.ListarSomenteDisponiveisEquipe = True
-            Assert.That(nomes(), [Is].EqualTo({"BEATRIZ COSTA", "PAULO ROCHA"}))
-            sel.PrimeiraLinhaEmBranco = True
-            Assert.That(nomes(), [Is].EqualTo({"", "BEATRIZ COSTA", "PAULO ROCHA"}))
+            Dim nomes = Function(item As String) Abre(janela, item).Controls.OfType(Of prSelecionaFiscal).First().cmbFiscal1.Items.Cast(Of FiscalWS.fiscalED).Select(Function(f) f.nomeFiscal).ToArray()
+            Assert.That(nomes("Fiscal"), [Is].EqualTo({"ANDRE MOURA", "BEATRIZ COSTA", "PAULO ROCHA"}))
+            Assert.That(nomes("Fiscais disponíveis"), [Is].EqualTo({"", "ANDRE MOURA", "PAULO ROCHA"}))
+            Assert.That(nomes("Fiscais disponíveis para equipe"), [Is].EqualTo({"", "BEATRIZ COSTA", "PAULO ROCHA"}))
         End Using
     End Sub
 
@@ -290,6 +336,32 @@ Public Class TestesCafTelas
             ' Mono's DropDownList combo raises no TextChanged on a new selection: raised here as .NET does.
             GetType(ComboBox).GetMethod("OnTextChanged", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tipo.cmbTipoCredenciado, {EventArgs.Empty})
             Assert.That(avisos, [Is].EqualTo(1))
+            tipo.cmbTipoCredenciado.SelectedIndex = 1
+            Dim pesquisar = tipo.Parent.Controls.OfType(Of Button).First(Function(b) b.Text = "Pesquisar")
+            Assert.That(Pesquisa(Sub() pesquisar.PerformClick(),
+                Sub(tela)
+                    Assert.That(C(Of TabControl)(tela, "TabPesquisa").TabPages.Count, [Is].EqualTo(1))
+                    Localiza(tela)
+                    Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(50))
+                    Grade(tela).Rows(0).Selected = True
+                    Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()
+                End Sub), [Is].EqualTo({"Credenciado: CFC001 - AUTO ESCOLA CENTRAL"}))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub MidiaSalvarValidaEMostraOsArquivosEscolhidos()
+        Using janela As New DRALAVO.frmPrincipal()
+            Dim midia = CType(Abre(janela, "Mídia"), frmMidiaLista)
+            Dim salvar = Function() Mensagens.Capturar(Sub() midia.PrOkCancelarAjuda1.Controls.OfType(Of Button).First(Function(b) b.Text = "Salvar").PerformClick())
+            Assert.That(salvar(), [Is].EqualTo({"Informe Tipo"}))
+            midia.cmbTipoMidia.SelectedIndex = 2
+            midia.txtMidia.Text = "/tmp/a.pdf" & vbNewLine & "/tmp/b.pdf" & vbNewLine
+            midia.mnuExcluir.PerformClick()
+            Assert.That(salvar(), [Is].EqualTo({"Informe Mídia"}))
+            midia.txtMidia.Text = "/tmp/a.pdf" & vbNewLine & "/tmp/b.pdf" & vbNewLine
+            Assert.That(salvar(), [Is].EqualTo({"Mídia: Documento" & vbNewLine & "/tmp/a.pdf" & vbNewLine & "/tmp/b.pdf" & vbNewLine}))
+            Assert.That(midia.IsDisposed, [Is].True)
         End Using
     End Sub
 

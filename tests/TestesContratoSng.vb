@@ -125,8 +125,11 @@ Public Class TestesContratoSng
     <Test>
     Public Sub MaisAcrescentaAProximaPaginaEDesligaNaPaginaCurta()
         Dim frm = Consulta()
-        Pesquisar(frm, 6, "10/01/2010")
         Dim mais = Achar(Of Button)(frm, "Mais")
+        ' On a list that holds no rows the footer button does nothing.
+        Assert.That(Mensagens.Capturar(Sub() mais.PerformClick()), [Is].Empty)
+        Assert.That(Coluna(frm, "colContrato"), [Is].Empty)
+        Pesquisar(frm, 6, "10/01/2010")
         Assert.That(Coluna(frm, "colContrato").Length, [Is].EqualTo(50))
         Assert.That(mais.Enabled, [Is].True)
         Assert.That(Mensagens.Capturar(Sub() mais.PerformClick()), [Is].Empty)

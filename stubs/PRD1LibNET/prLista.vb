@@ -77,7 +77,7 @@ Public Class prLista
 
     ''' <summary>OK: the dialog is closed afterwards unless a handler sets bCancelaUnloadAutomatico.</summary>
     Public Event BotaoOKClick(ByRef bCancelaUnloadAutomatico As Boolean)
-    ''' <summary>Raised with "btnRodape" by the footer button.</summary>
+    ''' <summary>Raised with "btnRodape" by the footer button, while the list holds rows.</summary>
     Public Event MenuClick(ByRef texto As String)
     Public Event BotaoLocalizarEnvia()
 
@@ -432,7 +432,7 @@ Public Class prLista
     End Sub
 
     Private Sub btnRodape_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRodape.Click
-        If Not ExecutaEventoMenuClick Then Exit Sub
+        If Not ExecutaEventoMenuClick OrElse grid.Rows.Count = 0 Then Exit Sub
         Dim texto As String = "btnRodape"
         RaiseEvent MenuClick(texto)
     End Sub

@@ -250,6 +250,7 @@ Namespace Controls.Listas
 
         Public Event BotaoLocalizarValida(sender As Object, e As BotaoLocalizarValidaEventArgs)
         Public Event BotaoLocalizarEnvia(sender As Object, e As EventArgs)
+        ''' <summary>Raised by the footer button, while the list holds rows.</summary>
         Public Event BotaoMaisClick(sender As Object, e As EventArgs)
         Public Event HabilitaItensMenuLista(sender As Object, e As EventArgs)
         Public Event ItemMenuClicado(sender As Object, e As ItemMenuClicadoEventArgs)
@@ -296,7 +297,7 @@ Namespace Controls.Listas
             mExcluir.Visible = False
             AddHandler pnCriterios.Resize, Sub() btnLocalizar.Location = New Point(pnCriterios.ClientSize.Width - btnLocalizar.Width - 8, 8)
             AddHandler btnLocalizar.Click, Sub() Localizar()
-            AddHandler btnMais.Click, Sub() RaiseEvent BotaoMaisClick(Me, EventArgs.Empty)
+            AddHandler btnMais.Click, Sub() If dgv.Rows.Count > 0 Then RaiseEvent BotaoMaisClick(Me, EventArgs.Empty)
             AddHandler btnFechar.Click, Sub() FindForm()?.Close()
             AddHandler btnAjuda.Click, Sub() Util.FunGen.MostraInfoPermissoes(FindForm())
             AddHandler dgv.SelectionChanged, Sub() RaiseEvent HabilitaItensMenuLista(Me, EventArgs.Empty)

@@ -138,11 +138,11 @@ Friend Module Caf
     End Function
 
     ''' <summary>The inspection, with the history rows of every stored inspection of the same accredited party (its own
-    ''' and the earlier ones).</summary>
+    ''' and the earlier ones); none for a number that doesn't exist.</summary>
     Private Function ConsultaFiscalizacao(op As XElement) As IEnumerable(Of Object)
         Dim f = ServidorSoap.Arg(Of ZALRIVO.FiscalizacaoWS.fiscalizacaoED)(op, "arg0")
         Dim fisc = mFiscalizacoes.FirstOrDefault(Function(x) x.nroIntFiscalizacao = f.nroIntFiscalizacao)
-        If fisc Is Nothing Then Throw New ArgumentException("Fiscalização " & f.nroIntFiscalizacao & " não encontrada.")
+        If fisc Is Nothing Then Return {}
         Dim mesmo = Function(x As ZALRIVO.FiscalizacaoWS.fiscalizacaoED) If(fisc.codClienteKgid200 <> "", Igual(x.codClienteKgid200, fisc.codClienteKgid200),
                                                                          Igual(x.docIdentKgid205, fisc.docIdentKgid205) AndAlso Igual(x.ufDocIdentKgid205, fisc.ufDocIdentKgid205))
         Dim linhas = mFiscalizacoes.Where(mesmo).Where(Function(x) x.historicoFiscalizacao IsNot Nothing).

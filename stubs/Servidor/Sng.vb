@@ -14,7 +14,6 @@ Friend Module Sng
         mHistoricos = ServidorSoap.Registros(Of Hist.historicoContratoED)(dados, "sng", "historicoContratoED")
         s.Operacao("sng/Contrato/lista", AddressOf ListaContratos)
         s.Operacao("sng/Contrato/consulta", Function(op) {Contrato(CLng(ServidorSoap.Texto(op, "nroIntContrato")))})
-        s.Operacao("sng/Contrato/altera", AddressOf Altera)
         s.Operacao("sng/HistoricoContrato/lista", AddressOf ListaHistoricos)
         s.Operacao("sng/HistoricoContrato/consulta", Function(op) {Historico(CLng(ServidorSoap.Texto(op, "nroIntHistorico")))})
         s.Operacao("sng/CertidaoContrato/geraCertidao", Function(op) {Emite(op, "R")})
@@ -55,13 +54,6 @@ Friend Module Sng
         Dim c = mContratos.FirstOrDefault(Function(x) x.nroIntContr = nro)
         If c Is Nothing Then Throw New ArgumentException("Contrato " & nro & " não encontrado.")
         Return c
-    End Function
-
-    Private Function Altera(op As XElement) As IEnumerable(Of Object)
-        Dim novo = ServidorSoap.Arg(Of Ctr.contratoED)(op, "contratoED")
-        mContratos(mContratos.IndexOf(Contrato(novo.nroIntContr))) = novo
-        NovoHistorico(novo, "A", Nothing)
-        Return {novo}
     End Function
 
     Private Function ListaHistoricos(op As XElement) As IEnumerable(Of Object)

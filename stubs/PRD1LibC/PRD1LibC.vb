@@ -1,6 +1,6 @@
 ' Stand-in for the PRD1LibC library (database helpers of the CAF client), which can't be had here: only what ZALRIVO
 ' calls. The SQL is handed on to the CAF SQLite database through Mono.Data.Sqlite; the connection string is the one
-' given to the constructor or, when none is given, the setting ConexaoCAF ("Data Source=<file>") read at each use.
+' given to the constructor.
 '
 ' Domain table read by GDDtrataBD.DescrDominio (the schema of the CAF database must create it):
 '     CREATE TABLE DOMINIO (TABELA TEXT NOT NULL, CODIGO INTEGER NOT NULL, DESCRICAO TEXT, PRIMARY KEY (TABELA, CODIGO))
@@ -9,9 +9,6 @@ Imports Mono.Data.Sqlite
 
 Friend Module BancoCAF
     Friend Function Abre(sConexao As String) As SqliteConnection
-        If String.IsNullOrEmpty(sConexao) Then
-            sConexao = System.Configuration.ConfigurationManager.AppSettings("ConexaoCAF")
-        End If
         Dim con As New SqliteConnection(sConexao)
         con.Open()
         Return con
@@ -26,7 +23,7 @@ End Enum
 Public Class PRDataBase
     Private ReadOnly msConexao As String
 
-    Public Sub New(Optional sConexao As String = Nothing)
+    Public Sub New(sConexao As String)
         msConexao = sConexao
     End Sub
 
@@ -97,7 +94,7 @@ End Class
 Public Class GDDtrataBD
     Private ReadOnly msConexao As String
 
-    Public Sub New(Optional sConexao As String = Nothing)
+    Public Sub New(sConexao As String)
         msConexao = sConexao
     End Sub
 

@@ -59,15 +59,16 @@ Public Class frmEmissaoCertidao
             ' The service is keyed by the internal contract number and returns the PDF as Base64
             ' text.
             pdf = mCertidaoWs.geraCertidao(contratoED.nroIntContr, prObsCertidao.Text)
-            ' A fixed name in the temp folder, so each certificate replaces the last; deleting
-            ' fails while a viewer still holds the old file open.
-            Dim File As String = PastaTemp() & "Certidao" & ".pdf"
+            ' A unique name in the temp folder, so a viewer still holding an earlier
+            ' certificate open does not block the new one.
+            Dim File As String = PastaTemp() & "Certidao" & Guid.NewGuid().ToString("N") & ".pdf"
             If IO.File.Exists(File) Then Kill(File)
             FunGen.ConvertFileFromBase64(pdf.ToString, File)
-            Dim processo As New Process
-            ' Opening the path hands the PDF to its associated program.
-            processo.StartInfo.FileName = File
-            processo.Start()
+            Using processo As New Process
+                ' Opening the path hands the PDF to its associated program.
+                processo.StartInfo.FileName = File
+                processo.Start()
+            End Using
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try

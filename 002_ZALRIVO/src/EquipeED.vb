@@ -33,7 +33,7 @@ Public Class EquipeED
     ''' </summary>
     Public Property SeqAtu() As Integer
         Get
-            Return CType(m_seqAtu, Integer)
+            Return m_seqAtu.GetValueOrDefault()
         End Get
         Set(ByVal Value As Integer)
             m_seqAtu = Value

@@ -52,6 +52,7 @@ Public Class TestesCafBanco
     <Test>
     Public Sub FiscalRNListaPorCadaFiltro()
         Assert.That(Filtro(0, "", "", ""), [Is].EqualTo("ANA SOUZA,BRUNO LIMA,CARLA SOUZA"))
+        Assert.That(Nomes(New FiscalRN().Lista(New FiscalED With {.codOperKSca01 = ""})), [Is].EqualTo("ANA SOUZA,BRUNO LIMA,CARLA SOUZA"))
         Assert.That(Filtro(200, "", "", ""), [Is].EqualTo("BRUNO LIMA"))
         Assert.That(Filtro(0, "OP1", "", ""), [Is].EqualTo("ANA SOUZA,CARLA SOUZA"))
         Assert.That(Filtro(0, "", "SOUZA", ""), [Is].EqualTo("ANA SOUZA,CARLA SOUZA"))

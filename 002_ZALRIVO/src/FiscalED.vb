@@ -33,7 +33,7 @@ Public Class FiscalED
     Private m_tpSituacao As System.Nullable(Of Integer)
     Public Property TpSituacao() As Integer
         Get
-            Return CType(m_tpSituacao, Integer)
+            Return m_tpSituacao.GetValueOrDefault()
         End Get
         Set(ByVal Value As Integer)
             m_tpSituacao = Value
@@ -46,7 +46,7 @@ Public Class FiscalED
     ''' </summary>
     Public Property NroMatriculaId() As Long
         Get
-            Return CType(m_nroMatriculaId, Long)
+            Return m_nroMatriculaId.GetValueOrDefault()
         End Get
         Set(ByVal Value As Long)
             m_nroMatriculaId = Value
@@ -86,7 +86,7 @@ Public Class FiscalED
     Private m_seqAtu As Nullable(Of Integer)
     Public Property SeqAtu() As Integer
         Get
-            Return CType(m_seqAtu, Integer)
+            Return m_seqAtu.GetValueOrDefault()
         End Get
         Set(ByVal Value As Integer)
             m_seqAtu = Value

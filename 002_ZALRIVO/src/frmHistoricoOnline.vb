@@ -39,6 +39,7 @@ Public Class frmHistoricoOnline
 
         Dim profissionalED As New ProfissionalWS.profissionalED
         Dim listaPenalidades() As ProfissionalWS.profissionalED
+        Try
 
         ' For situation 3 or 6, penalties come from the accredited data tied to this inspection.
         ' Otherwise they are looked up by professional or business. listaPenalidades is assigned
@@ -51,7 +52,7 @@ Public Class frmHistoricoOnline
             ' Only the key of the first record returned is used. consulta then replaces
             ' dadosCredenciadoED with the full record, including listaPenalidadeED.
             Dim listaDadosCred() As DadosCredenciadoWS.dadosCredenciadoED = dadosCredenciadoRN_WS.lista(dadosCredenciadoED, propLista)
-            If listaDadosCred Is Nothing = False Then
+            If listaDadosCred Is Nothing = False AndAlso listaDadosCred.Length > 0 Then
 
                 dadosCredenciadoED.nroIntDadosCredenciado = listaDadosCred(0).nroIntDadosCredenciado
                 dadosCredenciadoED.nroIntDadosCredenciadoSpecified = True
@@ -127,6 +128,12 @@ Public Class frmHistoricoOnline
 
             End If
         End If
+        Finally
+            FecharCliente(fiscalizacaoRNImplWS)
+            FecharCliente(historicoFiscalizacaoRNImplWS)
+            FecharCliente(profissionalRNImplWS)
+            FecharCliente(dadosCredenciadoRN_WS)
+        End Try
 
         ' The same fill as the first loop, but over the field names of
         ' ProfissionalWS.profissionalED.
@@ -590,6 +597,14 @@ Public Class frmHistoricoOnline
     ''' </summary>
     Private Sub btnFechar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFechar.Click
         Me.ParentForm.Close()
+    End Sub
+
+    Private Sub FecharCliente(ByVal cliente As System.ServiceModel.ICommunicationObject)
+        If cliente.State = System.ServiceModel.CommunicationState.Faulted Then
+            cliente.Abort()
+        Else
+            cliente.Close()
+        End If
     End Sub
 
 End Class

@@ -99,7 +99,7 @@ Public Class prSelecionaFiscal
                 cmbFiscal1.DataSource = Nothing
                 cmbFiscal1.Items.Clear()
 
-                cmbFiscal1.Sorted = True
+                cmbFiscal1.Sorted = False
 
                 If CCafGen.Logado() Then
                     Dim fiscalCliente As New FiscalWS.FiscalRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Fiscal"))
@@ -117,14 +117,20 @@ Public Class prSelecionaFiscal
 
                     Dim liFiscal() As FiscalWS.fiscalED
 
-                    ' The team filter is checked first, but the setters keep at most one flag set.
-                    If Me.m_bSomenteDisponiveisEquipe Then
-                        liFiscal = fiscalCliente.listaFiscaisDisponiveisParaEquipe(fiscal, propriedades)
-                    ElseIf Me.m_bSomenteDisponiveis Then
-                        liFiscal = fiscalCliente.listaFiscaisDisponiveis(fiscal, propriedades)
-                    Else
-                        liFiscal = fiscalCliente.lista(fiscal, propriedades)
-                    End If
+                    Try
+                        ' The team filter is checked first, but the setters keep at most one flag set.
+                        If Me.m_bSomenteDisponiveisEquipe Then
+                            liFiscal = fiscalCliente.listaFiscaisDisponiveisParaEquipe(fiscal, propriedades)
+                        ElseIf Me.m_bSomenteDisponiveis Then
+                            liFiscal = fiscalCliente.listaFiscaisDisponiveis(fiscal, propriedades)
+                        Else
+                            liFiscal = fiscalCliente.lista(fiscal, propriedades)
+                        End If
+                        fiscalCliente.Close()
+                    Catch
+                        fiscalCliente.Abort()
+                        Throw
+                    End Try
 
                     Dim liFiscalRetorno As New List(Of FiscalWS.fiscalED)
 

@@ -171,7 +171,7 @@ Public Class TestesContratoSng
 
     ''' <summary>Issues the document through the form T (Certidão or Súmula) for the contract of that placa: without an
     ''' observation, then with one; returns the messages and the PDF written under PastaTemp.</summary>
-    Private Function Emitir(Of T As Form)(placa As String, botao As String, obs As String, arquivo As String) As Tuple(Of List(Of String), String)
+    Private Function Emitir(Of T As Form)(placa As String, botao As String, obs As String, prefixo As String) As Tuple(Of List(Of String), String)
         Dim frm = Consulta()
         Pesquisar(frm, 1, placa)
         Clicar(frm, botao)
@@ -179,10 +179,19 @@ Public Class TestesContratoSng
         Dim imprimir = Achar(Of Button)(emissao, "btnImprimir")
         Dim avisos = Mensagens.Capturar(Sub() imprimir.PerformClick())
         Achar(Of Control)(emissao, If(botao = "Certidão", "prObsCertidao", "prObsSumula")).Text = obs
-        Dim caminho = Modulo.PastaTemp() & arquivo
-        IO.File.Delete(caminho)
-        avisos.AddRange(Mensagens.Capturar(Sub() imprimir.PerformClick()))
-        Return Tuple.Create(avisos, Text.Encoding.GetEncoding(28591).GetString(IO.File.ReadAllBytes(caminho)))
+        Dim r = NovoPdf(prefixo, Function() Mensagens.Capturar(Sub() imprimir.PerformClick()))
+        avisos.AddRange(r.Item1)
+        Return Tuple.Create(avisos, r.Item2)
+    End Function
+
+    ''' <summary>Runs acao, which returns the messages shown, and reads the one new PDF named prefixo… under PastaTemp:
+    ''' every issue gets a name of its own, so a viewer holding an earlier one open doesn't block it.</summary>
+    Private Function NovoPdf(prefixo As String, acao As Func(Of List(Of String))) As Tuple(Of List(Of String), String)
+        Dim antes = IO.Directory.GetFiles(Modulo.PastaTemp(), prefixo & "*.pdf")
+        Dim avisos = acao()
+        Dim novos = IO.Directory.GetFiles(Modulo.PastaTemp(), prefixo & "*.pdf").Except(antes).ToArray()
+        Assert.That(novos, Has.Length.EqualTo(1))
+        Return Tuple.Create(avisos, Text.Encoding.GetEncoding(28591).GetString(IO.File.ReadAllBytes(novos(0))))
     End Function
 
     ''' <summary>Process.Start of a .pdf path: under Mono with no desktop opener it fails with "Access denied", after
@@ -191,7 +200,7 @@ Public Class TestesContratoSng
 
     <Test>
     Public Sub CertidaoEscreveOPdfEntraNoHistoricoEReemite()
-        Dim r = Emitir(Of frmEmissaoCertidao)("AAA1002", "Certidão", "OBS CERTIDAO", "Certidao.pdf")
+        Dim r = Emitir(Of frmEmissaoCertidao)("AAA1002", "Certidão", "OBS CERTIDAO", "Certidao")
         Assert.That(r.Item1(0), [Is].EqualTo("Observação não informada!"))
         Assert.That(r.Item1.Skip(1), [Is].SubsetOf(AbrirPdf))
         Assert.That(r.Item2, Does.StartWith("%PDF").And.Contains("CERTIDÃO DE REGISTRO DE CONTRATO").And.Contains("OBS CERTIDAO").And.Contains("CTR-2"))
@@ -200,15 +209,14 @@ Public Class TestesContratoSng
         Clicar(frm, "Histórico")
         Dim hist = Tela(Of frmContratoHistorico)()
         Assert.That(Coluna(hist, "colOperacao"), [Is].EqualTo({"Certidão"}))
-        Dim caminho = Modulo.PastaTemp() & "Certidao.pdf"
-        IO.File.Delete(caminho)
-        Assert.That(Clicar(hist, "Reemitir"), [Is].SubsetOf(AbrirPdf))
-        Assert.That(Text.Encoding.GetEncoding(28591).GetString(IO.File.ReadAllBytes(caminho)), [Is].EqualTo(r.Item2))
+        Dim reemitida = NovoPdf("Certidao", Function() Clicar(hist, "Reemitir"))
+        Assert.That(reemitida.Item1, [Is].SubsetOf(AbrirPdf))
+        Assert.That(reemitida.Item2, [Is].EqualTo(r.Item2))
     End Sub
 
     <Test>
     Public Sub SumulaEscrevePdfEEntraNoHistorico()
-        Dim r = Emitir(Of frmEmissaoSumula)("AAA1003", "Súmula", "OBS SUMULA", "Sumula.pdf")
+        Dim r = Emitir(Of frmEmissaoSumula)("AAA1003", "Súmula", "OBS SUMULA", "Sumula")
         Assert.That(r.Item1(0), [Is].EqualTo("Observação não informada!"))
         Assert.That(r.Item1.Skip(1), [Is].SubsetOf(AbrirPdf))
         Assert.That(r.Item2, Does.StartWith("%PDF").And.Contains("SÚMULA DE REGISTRO DE CONTRATO").And.Contains("OBS SUMULA"))

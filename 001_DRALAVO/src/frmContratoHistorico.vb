@@ -288,18 +288,18 @@ Public Class frmContratoHistorico
             oHC = dtgHistoricoRegistro.ItemEDSelecionado
             Dim nIntDoc As Long = oHC.nroIntDocumento
             Dim sCert As String = mCertidaoWs.regeraCertidao(nIntDoc)
-            ' The file name is fixed, so each reissue replaces the previous PDF. If the old file
-            ' cannot be deleted, for example while it is still open, the error is reported and
-            ' nothing new is opened.
-            Dim sNome As String = Modulo.PastaTemp & "Certidao" & ".pdf"
+            ' A unique name, so a viewer still holding an earlier PDF open does not block the
+            ' reissue.
+            Dim sNome As String = Modulo.PastaTemp & "Certidao" & Guid.NewGuid().ToString("N") & ".pdf"
             If System.IO.File.Exists(sNome) Then Kill(sNome)
             FunGen.ConvertFileFromBase64(sCert.ToString, sNome)
-            Dim proc As New Process
-            Dim bReemite As Boolean = False
-            ' Starting a .pdf path opens it through the shell's file association. Process.Start in
-            ' .NET Framework uses the shell by default.
-            proc.StartInfo.FileName = sNome
-            proc.Start()
+            Using proc As New Process
+                Dim bReemite As Boolean = False
+                ' Starting a .pdf path opens it through the shell's file association. Process.Start in
+                ' .NET Framework uses the shell by default.
+                proc.StartInfo.FileName = sNome
+                proc.Start()
+            End Using
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try

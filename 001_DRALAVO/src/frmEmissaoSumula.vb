@@ -43,12 +43,13 @@ Public Class frmEmissaoSumula
     Private Sub EmiteSumula(ByVal contratoED As contratoED)
         Try
             Dim pdf As String = mSumulaWs.geraSumula(contratoED.nroIntContr, prObsSumula.Text)
-            Dim arquivo As String = PastaTemp() & "Sumula" & ".pdf"
+            Dim arquivo As String = PastaTemp() & "Sumula" & Guid.NewGuid().ToString("N") & ".pdf"
             If IO.File.Exists(arquivo) Then Kill(arquivo)
             FunGen.ConvertFileFromBase64(pdf, arquivo)
-            Dim processo As New Process
-            processo.StartInfo.FileName = arquivo
-            processo.Start()
+            Using processo As New Process
+                processo.StartInfo.FileName = arquivo
+                processo.Start()
+            End Using
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try

@@ -19,7 +19,7 @@ Public Module BancoCafTeste
     End Sub
 End Module
 
-''' <summary>The RN classes and screens on the CAF database (issue 8).</summary>
+''' <summary>The RN classes and screens on the CAF database.</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class TestesCafBanco
 

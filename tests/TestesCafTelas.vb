@@ -1,7 +1,7 @@
 Imports ZALRIVO
 Imports System.Reflection
 
-''' <summary>ZALRIVO's screens from the program's start (issue 7), on the stand-in CAF services and the CAF database.</summary>
+''' <summary>ZALRIVO's screens from the program's start, on the stand-in CAF services and the CAF database.</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class TestesCafTelas
     Private mServidor As Servidor.ServidorSoap

@@ -31,12 +31,12 @@ Public Class frmEmissaoCertidao
             If contratoED.dthContr IsNot Nothing Then prDataContrato.Text = CType(contratoED.dthContr, Date)
             ' The restriction code is compared as a number; any code other than 1, 2 or 3 leaves
             ' the field blank.
-            Select Case contratoED.tpRestr.ToString
-                Case 1
+            Select Case contratoED.tpRestr
+                Case tipoRestricaoEnum.ARREND_MERCANTIL
                     txtTipoRestricao.Text = "Arrendamento"
-                Case 2
+                Case tipoRestricaoEnum.RES_DOMINIO
                     txtTipoRestricao.Text = "Reserva de Domínio"
-                Case 3
+                Case tipoRestricaoEnum.ALIE_FIDUC
                     txtTipoRestricao.Text = "Alienação Fiduciária"
             End Select
 

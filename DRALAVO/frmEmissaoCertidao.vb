@@ -61,12 +61,12 @@ Public Class frmEmissaoCertidao
             pdf = mCertidaoWs.geraCertidao(contratoED.nroIntContr, prObsCertidao.Text)
             ' A unique name in the temp folder, so a viewer still holding an earlier
             ' certificate open does not block the new one.
-            Dim File As String = PastaTemp() & "Certidao" & Guid.NewGuid().ToString("N") & ".pdf"
-            If IO.File.Exists(File) Then Kill(File)
-            FunGen.ConvertFileFromBase64(pdf.ToString, File)
+            Dim arquivo As String = PastaTemp() & "Certidao" & Guid.NewGuid().ToString("N") & ".pdf"
+            If IO.File.Exists(arquivo) Then Kill(arquivo)
+            FunGen.ConvertFileFromBase64(pdf.ToString, arquivo)
             Using processo As New Process
                 ' Opening the path hands the PDF to its associated program.
-                processo.StartInfo.FileName = File
+                processo.StartInfo.FileName = arquivo
                 processo.Start()
             End Using
         Catch ex As Exception

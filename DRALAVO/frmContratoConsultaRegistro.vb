@@ -104,7 +104,6 @@ Public Class frmContratoConsultaRegistro
     End Sub
 
     Private Sub HabilitarItensMenu()
-        Dim cliente As New SngContratoWS.contratoED
         Dim MarcadaAlteravel As Boolean = Not Me.dtgConsultaRegistro.ItemEDSelecionado Is Nothing
 
         Try

@@ -294,7 +294,6 @@ Public Class frmContratoHistorico
             If System.IO.File.Exists(sNome) Then Kill(sNome)
             FunGen.ConvertFileFromBase64(sCert.ToString, sNome)
             Using proc As New Process
-                Dim bReemite As Boolean = False
                 ' Starting a .pdf path opens it through the shell's file association. Process.Start in
                 ' .NET Framework uses the shell by default.
                 proc.StartInfo.FileName = sNome

@@ -36,11 +36,11 @@ Partial Public Class frmContratoManutencao
             If prDataContrato.TextMask = "00/00/00" Then prDataContrato.TextMask = ""
             ' Only codes 1 to 3 are mapped. Any other code leaves the combo text as it was.
             Select Case contrato.tpRestr
-                Case 1
+                Case tipoRestricaoEnum.ARREND_MERCANTIL
                     cboTipoRestricao.Text = "Arrendamento"
-                Case 2
+                Case tipoRestricaoEnum.RES_DOMINIO
                     cboTipoRestricao.Text = "Reserva de Domínio"
-                Case 3
+                Case tipoRestricaoEnum.ALIE_FIDUC
                     cboTipoRestricao.Text = "Alienação Fiduciária"
             End Select
 
@@ -145,11 +145,11 @@ Partial Public Class frmContratoManutencao
             ' Same mapping as the current-contract view. Codes outside 1 to 3 leave the previous
             ' text.
             Select Case contrato.tpRestr
-                Case 1
+                Case tipoRestricaoEnum.ARREND_MERCANTIL
                     cboTipoRestricao.Text = "Arrendamento"
-                Case 2
+                Case tipoRestricaoEnum.RES_DOMINIO
                     cboTipoRestricao.Text = "Reserva de Domínio"
-                Case 3
+                Case tipoRestricaoEnum.ALIE_FIDUC
                     cboTipoRestricao.Text = "Alienação Fiduciária"
             End Select
 

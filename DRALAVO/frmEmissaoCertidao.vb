@@ -31,12 +31,12 @@ Public Class frmEmissaoCertidao
             If contratoED.dthContr IsNot Nothing Then prDataContrato.Text = CType(contratoED.dthContr, Date)
             ' The restriction code is compared as a number; any code other than 1, 2 or 3 leaves
             ' the field blank.
-            Select Case contratoED.tpRestr.ToString
-                Case 1
+            Select Case contratoED.tpRestr
+                Case tipoRestricaoEnum.ARREND_MERCANTIL
                     txtTipoRestricao.Text = "Arrendamento"
-                Case 2
+                Case tipoRestricaoEnum.RES_DOMINIO
                     txtTipoRestricao.Text = "Reserva de Domínio"
-                Case 3
+                Case tipoRestricaoEnum.ALIE_FIDUC
                     txtTipoRestricao.Text = "Alienação Fiduciária"
             End Select
 
@@ -61,12 +61,12 @@ Public Class frmEmissaoCertidao
             pdf = mCertidaoWs.geraCertidao(contratoED.nroIntContr, prObsCertidao.Text)
             ' A unique name in the temp folder, so a viewer still holding an earlier
             ' certificate open does not block the new one.
-            Dim File As String = PastaTemp() & "Certidao" & Guid.NewGuid().ToString("N") & ".pdf"
-            If IO.File.Exists(File) Then Kill(File)
-            FunGen.ConvertFileFromBase64(pdf.ToString, File)
+            Dim arquivo As String = PastaTemp() & "Certidao" & Guid.NewGuid().ToString("N") & ".pdf"
+            If IO.File.Exists(arquivo) Then Kill(arquivo)
+            FunGen.ConvertFileFromBase64(pdf.ToString, arquivo)
             Using processo As New Process
                 ' Opening the path hands the PDF to its associated program.
-                processo.StartInfo.FileName = File
+                processo.StartInfo.FileName = arquivo
                 processo.Start()
             End Using
         Catch ex As Exception

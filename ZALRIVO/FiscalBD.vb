@@ -213,8 +213,6 @@ Public Class FiscalBD
 
         dim oFiscal as FiscalED
 
-        'IO-7315
-        'Início
         If CCafGen.Logado Then
             Dim oRs As PRD1LibC.PRRecordSet
             Try
@@ -276,7 +274,6 @@ Public Class FiscalBD
                 con.Close()
             End Try
         End If
-        'Fim IO-7315
         
         Return list
     End Function

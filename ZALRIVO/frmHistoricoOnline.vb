@@ -183,7 +183,7 @@ Public Class frmHistoricoOnline
         ' -1 is a sentinel, so the first history row always opens a new box. A new box opens
         ' whenever nroIntFiscalizacao changes. Rows of one inspection must therefore arrive next
         ' to each other, or that inspection gets a second box.
-        Dim sFInadaOrig As Integer = -1
+        Dim iFiscalizacaoAnterior As Integer = -1
         Dim groupFiscalizacao As New GroupBox
 
         Dim lblTpFiscalizacao As New Label
@@ -195,17 +195,17 @@ Public Class frmHistoricoOnline
 
             For i As Integer = 0 To fiscalizacaoEDWS.historicoFiscalizacao.Length - 1
 
-                Dim nroIntFiscal As Integer = fiscalizacaoEDWS.historicoFiscalizacao(i).nroIntFiscalizacao
+                Dim nroIntFiscalizacao As Integer = fiscalizacaoEDWS.historicoFiscalizacao(i).nroIntFiscalizacao
                 ' Rows of the inspection being shown are left out; only earlier inspections are
                 ' listed.
-                If nroIntFiscal <> fiscalizacaoEDWS.nroIntFiscalizacao Then
+                If nroIntFiscalizacao <> fiscalizacaoEDWS.nroIntFiscalizacao Then
 
-                    If nroIntFiscal <> sFInadaOrig Then
+                    If nroIntFiscalizacao <> iFiscalizacaoAnterior Then
 
                         pendencia = True
                         apontamento = True
                         primeiraFiscalizacaoExibida = True
-                        sFInadaOrig = nroIntFiscal
+                        iFiscalizacaoAnterior = nroIntFiscalizacao
 
                         ' vLocX stays 0 only until the first row has been handled. From the second
                         ' box on, each box goes 10 px below the bottom of the previous box, using
@@ -280,8 +280,8 @@ Public Class frmHistoricoOnline
                                 lblOrigem.AutoSize = True
                                 groupFiscalizacao.Controls.Add(lblOrigem)
 
-                                Dim txtOrigem As New ListBox
-                                txtOrigem.Location = New Point(8 + lblOrigem.Width, vLocGY)
+                                Dim lstOrigem As New ListBox
+                                lstOrigem.Location = New Point(8 + lblOrigem.Width, vLocGY)
                                 If fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED Is Nothing = False Then
 
                                     For l = 0 To fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED.Length - 1
@@ -289,8 +289,8 @@ Public Class frmHistoricoOnline
                                         ' An origin code already in the list is not added again,
                                         ' since several evaluation rows can point to the same
                                         ' origin.
-                                        If txtOrigem.Items.Contains(CStr(fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED(l).anoCodFiscOrigem) & "/" & Format(fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED(l).seqCodFiscOrigem, "000000")) = False Then
-                                            txtOrigem.Items.Add(CStr(fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED(l).anoCodFiscOrigem) & "/" & Format(fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED(l).seqCodFiscOrigem, "000000"))
+                                        If lstOrigem.Items.Contains(CStr(fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED(l).anoCodFiscOrigem) & "/" & Format(fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED(l).seqCodFiscOrigem, "000000")) = False Then
+                                            lstOrigem.Items.Add(CStr(fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED(l).anoCodFiscOrigem) & "/" & Format(fiscalizacaoEDWS.historicoFiscalizacao(i).historicoAvaliacaoED(l).seqCodFiscOrigem, "000000"))
                                         End If
                                     Next
                                 End If
@@ -298,16 +298,16 @@ Public Class frmHistoricoOnline
                                 ' One origin gets a 17 px list. Zero or several origins get 30 px.
                                 ' vLocGY advances by the same height so the next line starts below
                                 ' the list.
-                                If txtOrigem.Items.Count = 1 Then
-                                    txtOrigem.Height = 17
+                                If lstOrigem.Items.Count = 1 Then
+                                    lstOrigem.Height = 17
                                     vLocGY += 17
                                 Else
-                                    txtOrigem.Height = 30
+                                    lstOrigem.Height = 30
                                     vLocGY += 30
                                 End If
 
-                                txtOrigem.Width = 90
-                                groupFiscalizacao.Controls.Add(txtOrigem)
+                                lstOrigem.Width = 90
+                                groupFiscalizacao.Controls.Add(lstOrigem)
 
                             End If
                         End If
@@ -574,19 +574,19 @@ Public Class frmHistoricoOnline
         ' Every box is widened to match the widest one so their right edges line up. TypeName
         ' matches only the exact GroupBox type, and the designer adds none, so only the boxes
         ' built above are affected.
-        Dim quantMaiorp As Integer = 0
-        Dim atrib As Control
-        For Each atrib In Me.Controls
-            If UCase(TypeName(atrib)) = UCase("GroupBox") Then
-                If quantMaiorp < atrib.Width Then
-                    quantMaiorp = atrib.Width
+        Dim larguraMaior As Integer = 0
+        Dim controle As Control
+        For Each controle In Me.Controls
+            If UCase(TypeName(controle)) = UCase("GroupBox") Then
+                If larguraMaior < controle.Width Then
+                    larguraMaior = controle.Width
                 End If
             End If
         Next
 
-        For Each atrib In Me.Controls
-            If UCase(TypeName(atrib)) = UCase("GroupBox") Then
-                atrib.Width = quantMaiorp
+        For Each controle In Me.Controls
+            If UCase(TypeName(controle)) = UCase("GroupBox") Then
+                controle.Width = larguraMaior
             End If
         Next
 

@@ -61,7 +61,6 @@ Public Class frmHistoricoOnline
                 Dim penalidadeED As New DadosCredenciadoWS.penalidadeED
                 If IsNothing(dadosCredenciadoED.listaPenalidadeED) = False Then
 
-                    Dim sPreenchimentoRow As String = ""
                     Dim i As Integer = 0
 
                     For Each penalidadeED In dadosCredenciadoED.listaPenalidadeED
@@ -138,7 +137,6 @@ Public Class frmHistoricoOnline
         ' The same fill as the first loop, but over the field names of
         ' ProfissionalWS.profissionalED.
         If IsNothing(listaPenalidades) = False Then
-            Dim sPreenchimentoRow As String = ""
             Dim i As Integer = 0
 
             For Each profissionalED In listaPenalidades

@@ -15,7 +15,6 @@ Public Class frmDetalhesDestinoFisc
         Dim objGroupBox As GroupBox
 
         Dim i, h As Integer
-        Dim ary() As Integer
         ' One bold font is shared by all section titles.
         Dim fontBold As New Font(Me.Font, FontStyle.Bold)
 
@@ -31,15 +30,11 @@ Public Class frmDetalhesDestinoFisc
         Dim alturaFinal As Integer = 190
         Dim alturaControles As Integer
 
-        Dim larguraMaiorBox As Integer = 0
-
         ' -1 means no group has been started yet. The header branch relies on no real inspection
         ' number being -1.
         Dim nroIntFiscalizacao As Integer = -1
 
         objGroupBox = New GroupBox()
-
-        Dim labelCodFisc As New Label()
 
         ' With no history, or no entry for this inspection, no group is built and only the buttons
         ' and the spacer label are shown. Me.AutoSize is then never set, and the designer size of
@@ -489,7 +484,6 @@ Public Class frmDetalhesDestinoFisc
 
                         objGroupBox.AutoSize = True
                     End If
-                    larguraMaiorBox = objGroupBox.Size.Width
                 End If
             Next
         End If

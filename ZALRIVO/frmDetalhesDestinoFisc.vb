@@ -11,7 +11,7 @@ Public Class frmDetalhesDestinoFisc
     Sub New(ByRef fiscalizacaoEDWS As FiscalizacaoWS.fiscalizacaoED)
 
         InitializeComponent()
-        Dim labelDestino As Label
+        Dim labelTipoFiscalizacao As Label
         Dim objGroupBox As GroupBox
 
         Dim i, h As Integer
@@ -100,14 +100,14 @@ Public Class frmDetalhesDestinoFisc
                         labelTipoFisc.AutoSize = True
                         objGroupBox.Controls.Add(labelTipoFisc)
 
-                        labelDestino = New Label()
-                        labelDestino.Text = pTrataBD.DescrDominio("TIPO_FISCALIZACAO", fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoFiscalizacao)
-                        labelDestino.Location = New Point(390, alturaControles)
-                        labelDestino.AutoSize = True
+                        labelTipoFiscalizacao = New Label()
+                        labelTipoFiscalizacao.Text = pTrataBD.DescrDominio("TIPO_FISCALIZACAO", fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoFiscalizacao)
+                        labelTipoFiscalizacao.Location = New Point(390, alturaControles)
+                        labelTipoFiscalizacao.AutoSize = True
                         ' Inspection type 2 appends the expediente description after " - ".
                         ' Expedientes 3 and 4 also get the origin list on a second row.
                         If fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoFiscalizacao = 2 Then
-                            labelDestino.Text = labelDestino.Text + " - " + pTrataBD.DescrDominio("TIPO_EXPEDIENTE", fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoExpediente)
+                            labelTipoFiscalizacao.Text = labelTipoFiscalizacao.Text + " - " + pTrataBD.DescrDominio("TIPO_EXPEDIENTE", fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoExpediente)
 
                             If fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoExpediente = 3 Or fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoExpediente = 4 Then
                                 alturaControles = alturaControles + 20
@@ -152,7 +152,7 @@ Public Class frmDetalhesDestinoFisc
                         End If
                         ' This label is added after the origin list but placed on the first row at
                         ' x 390, beside the "Tipo: " label.
-                        objGroupBox.Controls.Add(labelDestino)
+                        objGroupBox.Controls.Add(labelTipoFiscalizacao)
                         objGroupBox.AutoSize = True
                         Me.AutoSize = True
                     End If

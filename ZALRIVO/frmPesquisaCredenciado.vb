@@ -108,10 +108,7 @@ Partial Public Class frmPesquisaCredenciado
 
       If moTipoCredenciado Is Nothing Then 'Se Tipo Credenciado não foi informado, mostra ambas as abas...
         'Montando combo de tipo de credenciado para EMPRESAS...
-        Dim prTCombo As PRD1LibNET.prCombo
-        prTCombo = prTipoCredenciado
-        CCafGen.MontarComboTipoCredenciado(prTCombo, CCafGen.enTipoComboCredenciado.enEmpresas, False, msTransacao)
-        prTipoCredenciado = prTCombo
+        CCafGen.MontarComboTipoCredenciado(prTipoCredenciado, CCafGen.enTipoComboCredenciado.enEmpresas, False, msTransacao)
         ' Type 14 is the professional despachante type, so it is removed from the company type
         ' list.
         If prTipoCredenciado.IndexOf("14") >= 0 Then

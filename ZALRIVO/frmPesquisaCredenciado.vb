@@ -408,8 +408,8 @@ Partial Public Class frmPesquisaCredenciado
       End If
 
       If TabPesquisa.SelectedTab.Name.Equals("TabPage1") Then 'Empresas
-        Dim moWS As New CredenciadoWS.CredenciadoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Credenciado"))
-        CCafGen.gSubSetaDadosSessao(moWS)
+        Dim oWS As New CredenciadoWS.CredenciadoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Credenciado"))
+        CCafGen.gSubSetaDadosSessao(oWS)
 
         Dim oEmpresaED As New CredenciadoWS.credenciadoED
         Dim opplst As New CredenciadoWS.propriedadesLista
@@ -449,11 +449,11 @@ Partial Public Class frmPesquisaCredenciado
 
         Dim oLista As CredenciadoWS.credenciadoED()
         If mbPermissaoHistorico Then
-          oLista = moWS.listaPesquisaCredenciadoHistorico(oEmpresaED, opplst)
+          oLista = oWS.listaPesquisaCredenciadoHistorico(oEmpresaED, opplst)
         ElseIf mbPermissaoProcAdm Then
-          oLista = moWS.listaPesquisaCredenciadoProcessoAdministrativo(oEmpresaED, opplst)
+          oLista = oWS.listaPesquisaCredenciadoProcessoAdministrativo(oEmpresaED, opplst)
         Else
-          oLista = moWS.listaPesquisaCredenciado(oEmpresaED, opplst)
+          oLista = oWS.listaPesquisaCredenciado(oEmpresaED, opplst)
         End If
 
         If oLista IsNot Nothing Then
@@ -489,10 +489,10 @@ Partial Public Class frmPesquisaCredenciado
           prLista.BotaoRodapeEnable = False
         End If
       Else  'Profissionais
-        Dim moWS As New CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("CredenciadoProfissional"))
-        CCafGen.gSubSetaDadosSessao(moWS)
+        Dim oWS As New CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("CredenciadoProfissional"))
+        CCafGen.gSubSetaDadosSessao(oWS)
 
-        Dim oEmpresaED As New CredenciadoProfissionalWS.credenciadoProfissionalED
+        Dim oProfissionalED As New CredenciadoProfissionalWS.credenciadoProfissionalED
         Dim opplst As New CredenciadoProfissionalWS.propriedadesLista
         opplst.primeiro = miContinuacao
         opplst.quantidade = iQTDCont
@@ -502,37 +502,37 @@ Partial Public Class frmPesquisaCredenciado
         opplst.ordenacao(0).crescente = True
 
         If cmbMunicipioP.SelectedItem IsNot Nothing AndAlso cmbMunicipioP.SelectedValue <> 0 Then
-          oEmpresaED.k205CodMunic = CInt(cmbMunicipioP.SelectedValue)
-          oEmpresaED.k205CodMunicSpecified = True
+          oProfissionalED.k205CodMunic = CInt(cmbMunicipioP.SelectedValue)
+          oProfissionalED.k205CodMunicSpecified = True
         End If
 
         If txtIdentidade.Text.Trim <> String.Empty Then
-          oEmpresaED.k205DocIdent = txtIdentidade.Text.Trim
+          oProfissionalED.k205DocIdent = txtIdentidade.Text.Trim
           ' The UF is sent only together with the identity number, matching the pairing rule in
           ' ValidaCampos.
-          oEmpresaED.k205UfDocIdent = cmbUF.Text.ToUpper
+          oProfissionalED.k205UfDocIdent = cmbUF.Text.ToUpper
         End If
 
         If txtNome.Text.Trim <> String.Empty Then
-          oEmpresaED.k205Nome = txtNome.Text.ToUpper.Trim
+          oProfissionalED.k205Nome = txtNome.Text.ToUpper.Trim
         End If
 
         If Me.txtCPF.Text <> "   ,   ,   /" Then
-          oEmpresaED.k205NroCpf = CCafGen.TiraMascaraCPF(Me.txtCPF.Text)
-          oEmpresaED.k205NroCpfSpecified = True
+          oProfissionalED.k205NroCpf = CCafGen.TiraMascaraCPF(Me.txtCPF.Text)
+          oProfissionalED.k205NroCpfSpecified = True
         End If
 
         ' The entry type only filters professionals when it is a professional type. Otherwise the
         ' despachante-only mode forces type 14.
         If moTipoCredenciado IsNot Nothing AndAlso moTipoCredenciado.TipoCredenciado = TipoCredenciadoED.enTipoCredenciado.enProfissional Then
-          oEmpresaED.tpCreden = moTipoCredenciado.CodigoTpCredenciado
-          oEmpresaED.tpCredenSpecified = True
+          oProfissionalED.tpCreden = moTipoCredenciado.CodigoTpCredenciado
+          oProfissionalED.tpCredenSpecified = True
         ElseIf (Me.m_TipoPesqProfis = enTipoPesquisaProfissional.enSomenteDespachante) Then
-          oEmpresaED.tpCreden = 14 '14 Despachante Registrado no Contran
-          oEmpresaED.tpCredenSpecified = True
+          oProfissionalED.tpCreden = 14 '14 Despachante Registrado no Contran
+          oProfissionalED.tpCredenSpecified = True
         End If
 
-        Dim oLista() As CredenciadoProfissionalWS.credenciadoProfissionalED = moWS.listaPesquisaCredenciadoProfissional(oEmpresaED, opplst)
+        Dim oLista() As CredenciadoProfissionalWS.credenciadoProfissionalED = oWS.listaPesquisaCredenciadoProfissional(oProfissionalED, opplst)
 
         If oLista IsNot Nothing Then
           prLista.AddElemento(oLista, True)

@@ -56,7 +56,7 @@ Public Class frmMidiaLista
                 For i = 0 To OpenFileDialog1.FileNames.Length - 1
                     ' Appends rather than replaces, so each browse adds its paths, one per line,
                     ' to those already collected.
-                    txtMidia.Text += OpenFileDialog1.FileNames(i).ToString + vbNewLine
+                    txtMidia.Text += OpenFileDialog1.FileNames(i) + vbNewLine
                 Next
             End If
 

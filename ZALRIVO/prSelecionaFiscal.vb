@@ -55,7 +55,7 @@ Public Class prSelecionaFiscal
         End Get
         Set(ByVal value As Integer)
             ' Keeps the right edge fixed. Moving Left from 44 to 30 widens the combo by 14.
-            Dim iDiferenca As Integer = Int(value - cmbFiscal1.Location.X)
+            Dim iDiferenca As Integer = value - cmbFiscal1.Location.X
             cmbFiscal1.Location = New System.Drawing.Point(value, cmbFiscal1.Location.Y)
             cmbFiscal1.Width -= iDiferenca
 

@@ -14,11 +14,11 @@ Public Class GddTipoDestinoRN
 
         Return liGddTipoDestinoED
     End Function
-    Public Function Consulta(ByVal ocodGddTipoDestino As Integer) As GddTipoDestinoED
+    Public Function Consulta(ByVal codGddTipoDestino As Integer) As GddTipoDestinoED
         Dim gddTipoDestinoBD As New GddTipoDestinoBD
         Dim gddTipoDestinoED As New GddTipoDestinoED
         ' The code is stored only to be read back; the object is replaced by the Consulta result.
-        gddTipoDestinoED.CodGddTipoDestino = ocodGddTipoDestino
+        gddTipoDestinoED.CodGddTipoDestino = codGddTipoDestino
         Try
             gddTipoDestinoED = gddTipoDestinoBD.Consulta(gddTipoDestinoED.CodGddTipoDestino)
         Catch ex As Exception

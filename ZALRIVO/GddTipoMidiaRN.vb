@@ -14,11 +14,11 @@ Public Class GddTipoMidiaRN
 
         Return liGddTipoMidiaED
     End Function
-    Public Function Consulta(ByVal ocodGddTipoMidia As Integer) As GddTipoMidiaED
+    Public Function Consulta(ByVal codGddTipoMidia As Integer) As GddTipoMidiaED
         Dim gddTipoMidiaBD As New GddTipoMidiaBD
         Dim gddTipoMidiaED As New GddTipoMidiaED
         ' The code is stored only to be read back; the object is replaced by the Consulta result.
-        gddTipoMidiaED.CodGddTipoMidia = ocodGddTipoMidia
+        gddTipoMidiaED.CodGddTipoMidia = codGddTipoMidia
         Try
             gddTipoMidiaED = gddTipoMidiaBD.Consulta(gddTipoMidiaED.CodGddTipoMidia)
         Catch ex As Exception

@@ -63,11 +63,11 @@ Public Class frmDetalhesDestinoFisc
                         objGroupBox.Location = New Point(8, alturaFinal)
                         Me.Controls.Add(objGroupBox)
 
-                        Dim labelAno As New Label()
-                        labelAno.Text = "Cod. Fiscalização: "
-                        labelAno.Location = New Point(8, alturaControles)
-                        labelAno.AutoSize = True
-                        objGroupBox.Controls.Add(labelAno)
+                        Dim labelCodFiscalizacao As New Label()
+                        labelCodFiscalizacao.Text = "Cod. Fiscalização: "
+                        labelCodFiscalizacao.Location = New Point(8, alturaControles)
+                        labelCodFiscalizacao.AutoSize = True
+                        objGroupBox.Controls.Add(labelCodFiscalizacao)
 
                         Dim labelCodigoFisc As New Label()
                         ' The sequence is padded to six digits, so 42 becomes "000042" and the
@@ -88,11 +88,11 @@ Public Class frmDetalhesDestinoFisc
                         labelDataAbertura.AutoSize = True
                         objGroupBox.Controls.Add(labelDataAbertura)
 
-                        Dim labelAnoAbertura As New Label()
-                        labelAnoAbertura.Text = fiscalizacaoEDWS.historicoFiscalizacao(i).dthAbertura.ToString("dd/MM/yyyy")
-                        labelAnoAbertura.Location = New Point(280, alturaControles)
-                        labelAnoAbertura.AutoSize = True
-                        objGroupBox.Controls.Add(labelAnoAbertura)
+                        Dim labelDthAbertura As New Label()
+                        labelDthAbertura.Text = fiscalizacaoEDWS.historicoFiscalizacao(i).dthAbertura.ToString("dd/MM/yyyy")
+                        labelDthAbertura.Location = New Point(280, alturaControles)
+                        labelDthAbertura.AutoSize = True
+                        objGroupBox.Controls.Add(labelDthAbertura)
 
                         Dim labelTipoFisc As New Label()
                         labelTipoFisc.Text = "Tipo: "

@@ -30,7 +30,6 @@ Public Class frmHistoricoOnline
         Dim dadosCredenciadoRN_WS As New DadosCredenciadoWS.DadosCredenciadoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("DadosCredenciado"))
         Dim dadosCredenciadoED As New DadosCredenciadoWS.dadosCredenciadoED
 
-        Dim propriedadesListaFisc As New HistoricoFiscalizacaoWS.propriedadesLista
         Dim primeiraFiscalizacaoExibida As Boolean = True
 
         ' Each client gets the session data before any of the calls below. A new client added here

@@ -11,11 +11,10 @@ Public Class frmDetalhesDestinoFisc
     Sub New(ByRef fiscalizacaoEDWS As FiscalizacaoWS.fiscalizacaoED)
 
         InitializeComponent()
-        Dim labelDestino As Label
+        Dim labelTipoFiscalizacao As Label
         Dim objGroupBox As GroupBox
 
         Dim i, h As Integer
-        Dim ary() As Integer
         ' One bold font is shared by all section titles.
         Dim fontBold As New Font(Me.Font, FontStyle.Bold)
 
@@ -31,15 +30,11 @@ Public Class frmDetalhesDestinoFisc
         Dim alturaFinal As Integer = 190
         Dim alturaControles As Integer
 
-        Dim larguraMaiorBox As Integer = 0
-
         ' -1 means no group has been started yet. The header branch relies on no real inspection
         ' number being -1.
         Dim nroIntFiscalizacao As Integer = -1
 
         objGroupBox = New GroupBox()
-
-        Dim labelCodFisc As New Label()
 
         ' With no history, or no entry for this inspection, no group is built and only the buttons
         ' and the spacer label are shown. Me.AutoSize is then never set, and the designer size of
@@ -68,11 +63,11 @@ Public Class frmDetalhesDestinoFisc
                         objGroupBox.Location = New Point(8, alturaFinal)
                         Me.Controls.Add(objGroupBox)
 
-                        Dim labelAno As New Label()
-                        labelAno.Text = "Cod. Fiscalização: "
-                        labelAno.Location = New Point(8, alturaControles)
-                        labelAno.AutoSize = True
-                        objGroupBox.Controls.Add(labelAno)
+                        Dim labelCodFiscalizacao As New Label()
+                        labelCodFiscalizacao.Text = "Cod. Fiscalização: "
+                        labelCodFiscalizacao.Location = New Point(8, alturaControles)
+                        labelCodFiscalizacao.AutoSize = True
+                        objGroupBox.Controls.Add(labelCodFiscalizacao)
 
                         Dim labelCodigoFisc As New Label()
                         ' The sequence is padded to six digits, so 42 becomes "000042" and the
@@ -93,11 +88,11 @@ Public Class frmDetalhesDestinoFisc
                         labelDataAbertura.AutoSize = True
                         objGroupBox.Controls.Add(labelDataAbertura)
 
-                        Dim labelAnoAbertura As New Label()
-                        labelAnoAbertura.Text = fiscalizacaoEDWS.historicoFiscalizacao(i).dthAbertura.ToString("dd/MM/yyyy")
-                        labelAnoAbertura.Location = New Point(280, alturaControles)
-                        labelAnoAbertura.AutoSize = True
-                        objGroupBox.Controls.Add(labelAnoAbertura)
+                        Dim labelDthAbertura As New Label()
+                        labelDthAbertura.Text = fiscalizacaoEDWS.historicoFiscalizacao(i).dthAbertura.ToString("dd/MM/yyyy")
+                        labelDthAbertura.Location = New Point(280, alturaControles)
+                        labelDthAbertura.AutoSize = True
+                        objGroupBox.Controls.Add(labelDthAbertura)
 
                         Dim labelTipoFisc As New Label()
                         labelTipoFisc.Text = "Tipo: "
@@ -105,14 +100,14 @@ Public Class frmDetalhesDestinoFisc
                         labelTipoFisc.AutoSize = True
                         objGroupBox.Controls.Add(labelTipoFisc)
 
-                        labelDestino = New Label()
-                        labelDestino.Text = pTrataBD.DescrDominio("TIPO_FISCALIZACAO", fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoFiscalizacao)
-                        labelDestino.Location = New Point(390, alturaControles)
-                        labelDestino.AutoSize = True
+                        labelTipoFiscalizacao = New Label()
+                        labelTipoFiscalizacao.Text = pTrataBD.DescrDominio("TIPO_FISCALIZACAO", fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoFiscalizacao)
+                        labelTipoFiscalizacao.Location = New Point(390, alturaControles)
+                        labelTipoFiscalizacao.AutoSize = True
                         ' Inspection type 2 appends the expediente description after " - ".
                         ' Expedientes 3 and 4 also get the origin list on a second row.
                         If fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoFiscalizacao = 2 Then
-                            labelDestino.Text = labelDestino.Text + " - " + pTrataBD.DescrDominio("TIPO_EXPEDIENTE", fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoExpediente)
+                            labelTipoFiscalizacao.Text = labelTipoFiscalizacao.Text + " - " + pTrataBD.DescrDominio("TIPO_EXPEDIENTE", fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoExpediente)
 
                             If fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoExpediente = 3 Or fiscalizacaoEDWS.historicoFiscalizacao(i).codGddTipoExpediente = 4 Then
                                 alturaControles = alturaControles + 20
@@ -157,7 +152,7 @@ Public Class frmDetalhesDestinoFisc
                         End If
                         ' This label is added after the origin list but placed on the first row at
                         ' x 390, beside the "Tipo: " label.
-                        objGroupBox.Controls.Add(labelDestino)
+                        objGroupBox.Controls.Add(labelTipoFiscalizacao)
                         objGroupBox.AutoSize = True
                         Me.AutoSize = True
                     End If
@@ -489,7 +484,6 @@ Public Class frmDetalhesDestinoFisc
 
                         objGroupBox.AutoSize = True
                     End If
-                    larguraMaiorBox = objGroupBox.Size.Width
                 End If
             Next
         End If

@@ -73,7 +73,7 @@ Public Class TestesCafTelas
         CCafGen.psUsuario = Configuration.ConfigurationManager.AppSettings("Usuario")
     End Sub
 
-    Private Shared Function C(Of T As Control)(pai As Control, nome As String) As T
+    Private Shared Function Controle(Of T As Control)(pai As Control, nome As String) As T
         Return CType(pai.Controls.Find(nome, True)(0), T)
     End Function
 
@@ -82,12 +82,12 @@ Public Class TestesCafTelas
     End Function
 
     Private Shared Function Grade(tela As Control) As DataGridView
-        Return C(Of PRD1LibNET.prLista)(tela, "prLista").Controls.OfType(Of DataGridView)().First()
+        Return Controle(Of PRD1LibNET.prLista)(tela, "prLista").Controls.OfType(Of DataGridView)().First()
     End Function
 
     ''' <summary>"Localizar" on the list, returning the messages it shows.</summary>
     Private Shared Function Localiza(tela As Control) As List(Of String)
-        Return Mensagens.Capturar(Sub() Botao(C(Of Control)(tela, "prLista"), "Localizar").PerformClick())
+        Return Mensagens.Capturar(Sub() Botao(Controle(Of Control)(tela, "prLista"), "Localizar").PerformClick())
     End Function
 
     Private Shared Function Coluna(tela As Control, nome As String) As String()
@@ -137,30 +137,30 @@ Public Class TestesCafTelas
     Public Sub PesquisaCredenciadoEmpresasPorCadaCriterioEMais()
         Pesquisa("Pesquisa credenciado",
             Sub(tela)
-                Assert.That(Mensagens.Capturar(Sub() Botao(C(Of Control)(tela, "prLista"), "Mais").PerformClick()), [Is].Empty)
+                Assert.That(Mensagens.Capturar(Sub() Botao(Controle(Of Control)(tela, "prLista"), "Mais").PerformClick()), [Is].Empty)
                 Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(0))
                 Assert.That(Localiza(tela), [Is].EqualTo({"É obrigatório informar no mínimo um critério de pesquisa"}))
-                Dim tipo = C(Of PRD1LibNET.prCombo)(tela, "prTipoCredenciado")
+                Dim tipo = Controle(Of PRD1LibNET.prCombo)(tela, "prTipoCredenciado")
                 Assert.That(tipo.IndexOf("14"), [Is].EqualTo(-1))
                 tipo.SelectedIndex = tipo.IndexOf("1")
                 Localiza(tela)
                 Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(50))
-                Assert.That(Botao(C(Of Control)(tela, "prLista"), "Mais").Enabled, [Is].True)
-                Botao(C(Of Control)(tela, "prLista"), "Mais").PerformClick()
+                Assert.That(Botao(Controle(Of Control)(tela, "prLista"), "Mais").Enabled, [Is].True)
+                Botao(Controle(Of Control)(tela, "prLista"), "Mais").PerformClick()
                 Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(57))
-                Assert.That(Botao(C(Of Control)(tela, "prLista"), "Mais").Enabled, [Is].False)
+                Assert.That(Botao(Controle(Of Control)(tela, "prLista"), "Mais").Enabled, [Is].False)
                 tipo.SelectedIndex = -1
-                C(Of ComboBox)(tela, "cmbMunicipioC").SelectedValue = 4314902
+                Controle(Of ComboBox)(tela, "cmbMunicipioC").SelectedValue = 4314902
                 Localiza(tela)
                 Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CFC001 - AUTO ESCOLA CENTRAL"}))
                 Assert.That(Coluna(tela, "Municipio"), [Is].EqualTo({"PORTO ALEGRE"}))
                 Assert.That(Coluna(tela, "Situacao"), [Is].EqualTo({"Credenciado"}))
-                C(Of ComboBox)(tela, "cmbMunicipioC").SelectedIndex = -1
-                C(Of Control)(tela, "txtNomeFantasia").Text = "auto escola b"
+                Controle(Of ComboBox)(tela, "cmbMunicipioC").SelectedIndex = -1
+                Controle(Of Control)(tela, "txtNomeFantasia").Text = "auto escola b"
                 Localiza(tela)
                 Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CFC002 - AUTO ESCOLA BOM CAMINHO"}))
-                C(Of Control)(tela, "txtNomeFantasia").Text = ""
-                C(Of Control)(tela, "txtCodCreden").Text = "crva010"
+                Controle(Of Control)(tela, "txtNomeFantasia").Text = ""
+                Controle(Of Control)(tela, "txtCodCreden").Text = "crva010"
                 Assert.That(Localiza(tela), [Is].EqualTo({"Nenhum registro encontrado"}))
             End Sub)
     End Sub
@@ -169,16 +169,16 @@ Public Class TestesCafTelas
     Public Sub PesquisaCredenciadoTransacaoEscolheABuscaEOkDevolveOEscolhido()
         Dim ed = Pesquisa("Pesquisa credenciado em histórico",
             Sub(tela)
-                Assert.That(C(Of TabControl)(tela, "TabPesquisa").TabPages.Count, [Is].EqualTo(1))
-                C(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
+                Assert.That(Controle(Of TabControl)(tela, "TabPesquisa").TabPages.Count, [Is].EqualTo(1))
+                Controle(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
                 Localiza(tela)
                 Grade(tela).Rows(0).Selected = True
-                Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()
+                Botao(Controle(Of Control)(tela, "prLista"), "OK").PerformClick()
             End Sub)
         Assert.That(ed, [Is].EqualTo({"Credenciado: CRVA010 - CRVA CANOAS"}))
         ed = Pesquisa("Pesquisa credenciado em processo administrativo",
             Sub(tela)
-                C(Of Control)(tela, "txtNomeFantasia").Text = "AUTO ESCOLA"
+                Controle(Of Control)(tela, "txtNomeFantasia").Text = "AUTO ESCOLA"
                 Localiza(tela)
                 Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(1))
                 Grade(tela).Rows(0).Selected = True
@@ -187,8 +187,8 @@ Public Class TestesCafTelas
         Assert.That(ed, [Is].EqualTo({"Credenciado: CFC001 - AUTO ESCOLA CENTRAL"}))
         ed = Pesquisa("Pesquisa credenciado",
             Sub(tela)
-                Assert.That(Mensagens.Capturar(Sub() Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()), [Is].EqualTo({"Selecione um credenciado."}))
-                C(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
+                Assert.That(Mensagens.Capturar(Sub() Botao(Controle(Of Control)(tela, "prLista"), "OK").PerformClick()), [Is].EqualTo({"Selecione um credenciado."}))
+                Controle(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
                 Assert.That(Localiza(tela), [Is].EqualTo({"Nenhum registro encontrado"}))
             End Sub)
         Assert.That(ed, [Is].Empty)
@@ -198,8 +198,8 @@ Public Class TestesCafTelas
     Public Sub PesquisaCredenciadoProfissionais()
         Dim ed = Pesquisa("Pesquisa credenciado",
             Sub(tela)
-                C(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
-                Dim cpf = C(Of MaskedTextBox)(tela, "txtCPF"), ident = C(Of Control)(tela, "txtIdentidade"), uf = C(Of PRD1LibNET.prUF)(tela, "cmbUF")
+                Controle(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
+                Dim cpf = Controle(Of MaskedTextBox)(tela, "txtCPF"), ident = Controle(Of Control)(tela, "txtIdentidade"), uf = Controle(Of PRD1LibNET.prUF)(tela, "cmbUF")
                 cpf.Text = "12345678900"
                 Assert.That(Localiza(tela), [Is].EqualTo({"CPF inválido."}))
                 cpf.Text = "12345678909"
@@ -216,22 +216,22 @@ Public Class TestesCafTelas
                 ident.Text = ""
                 Assert.That(Localiza(tela), [Is].EqualTo({"Informe o nº da identidade quando a UF for informada."}))
                 uf.SelectedIndex = -1
-                C(Of ComboBox)(tela, "cmbMunicipioP").SelectedValue = 4305108
+                Controle(Of ComboBox)(tela, "cmbMunicipioP").SelectedValue = 4305108
                 Localiza(tela)
                 Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CARLA DIAS"}))
-                C(Of ComboBox)(tela, "cmbMunicipioP").SelectedIndex = -1
-                C(Of Control)(tela, "txtNome").Text = "carl"
+                Controle(Of ComboBox)(tela, "cmbMunicipioP").SelectedIndex = -1
+                Controle(Of Control)(tela, "txtNome").Text = "carl"
                 Localiza(tela)
                 Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CARLA DIAS", "CARLOS PEREIRA"}))
                 Grade(tela).ClearSelection()
                 Grade(tela).Rows(1).Selected = True
-                Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()
+                Botao(Controle(Of Control)(tela, "prLista"), "OK").PerformClick()
             End Sub)
         Assert.That(ed, [Is].EqualTo({"Credenciado: CARLOS PEREIRA"}))
         Pesquisa("Pesquisa despachante",
             Sub(tela)
-                C(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
-                C(Of Control)(tela, "txtNome").Text = "carl"
+                Controle(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
+                Controle(Of Control)(tela, "txtNome").Text = "carl"
                 Localiza(tela)
                 Assert.That(Coluna(tela, "Credenciado"), [Is].EqualTo({"CARLOS PEREIRA"}))
             End Sub)
@@ -242,7 +242,7 @@ Public Class TestesCafTelas
     End Function
 
     Private Shared Function Penalidades(historico As Control) As String
-        Return String.Join(";", C(Of DataGridView)(historico, "dgvPenalidades").Rows.Cast(Of DataGridViewRow).
+        Return String.Join(";", Controle(Of DataGridView)(historico, "dgvPenalidades").Rows.Cast(Of DataGridViewRow).
                            Select(Function(r) r.Cells("tipoPenalidade").Value & " " & r.Cells("dataHora").Value))
     End Function
 
@@ -340,11 +340,11 @@ Public Class TestesCafTelas
             Dim pesquisar = tipo.Parent.Controls.OfType(Of Button).First(Function(b) b.Text = "Pesquisar")
             Assert.That(Pesquisa(Sub() pesquisar.PerformClick(),
                 Sub(tela)
-                    Assert.That(C(Of TabControl)(tela, "TabPesquisa").TabPages.Count, [Is].EqualTo(1))
+                    Assert.That(Controle(Of TabControl)(tela, "TabPesquisa").TabPages.Count, [Is].EqualTo(1))
                     Localiza(tela)
                     Assert.That(Grade(tela).Rows.Count, [Is].EqualTo(50))
                     Grade(tela).Rows(0).Selected = True
-                    Botao(C(Of Control)(tela, "prLista"), "OK").PerformClick()
+                    Botao(Controle(Of Control)(tela, "prLista"), "OK").PerformClick()
                 End Sub), [Is].EqualTo({"Credenciado: CFC001 - AUTO ESCOLA CENTRAL"}))
         End Using
     End Sub

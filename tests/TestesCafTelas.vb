@@ -167,7 +167,7 @@ Public Class TestesCafTelas
 
     <Test>
     Public Sub PesquisaCredenciadoTransacaoEscolheABuscaEOkDevolveOEscolhido()
-        Dim ed = Pesquisa("Pesquisa credenciado em histórico",
+        Dim escolhido = Pesquisa("Pesquisa credenciado em histórico",
             Sub(tela)
                 Assert.That(Controle(Of TabControl)(tela, "TabPesquisa").TabPages.Count, [Is].EqualTo(1))
                 Controle(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
@@ -175,8 +175,8 @@ Public Class TestesCafTelas
                 Grade(tela).Rows(0).Selected = True
                 Botao(Controle(Of Control)(tela, "prLista"), "OK").PerformClick()
             End Sub)
-        Assert.That(ed, [Is].EqualTo({"Credenciado: CRVA010 - CRVA CANOAS"}))
-        ed = Pesquisa("Pesquisa credenciado em processo administrativo",
+        Assert.That(escolhido, [Is].EqualTo({"Credenciado: CRVA010 - CRVA CANOAS"}))
+        escolhido = Pesquisa("Pesquisa credenciado em processo administrativo",
             Sub(tela)
                 Controle(Of Control)(tela, "txtNomeFantasia").Text = "AUTO ESCOLA"
                 Localiza(tela)
@@ -184,19 +184,19 @@ Public Class TestesCafTelas
                 Grade(tela).Rows(0).Selected = True
                 GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grade(tela), {New DataGridViewCellEventArgs(0, 0)})
             End Sub)
-        Assert.That(ed, [Is].EqualTo({"Credenciado: CFC001 - AUTO ESCOLA CENTRAL"}))
-        ed = Pesquisa("Pesquisa credenciado",
+        Assert.That(escolhido, [Is].EqualTo({"Credenciado: CFC001 - AUTO ESCOLA CENTRAL"}))
+        escolhido = Pesquisa("Pesquisa credenciado",
             Sub(tela)
                 Assert.That(Mensagens.Capturar(Sub() Botao(Controle(Of Control)(tela, "prLista"), "OK").PerformClick()), [Is].EqualTo({"Selecione um credenciado."}))
                 Controle(Of Control)(tela, "txtCodCreden").Text = "CRVA010"
                 Assert.That(Localiza(tela), [Is].EqualTo({"Nenhum registro encontrado"}))
             End Sub)
-        Assert.That(ed, [Is].Empty)
+        Assert.That(escolhido, [Is].Empty)
     End Sub
 
     <Test>
     Public Sub PesquisaCredenciadoProfissionais()
-        Dim ed = Pesquisa("Pesquisa credenciado",
+        Dim escolhido = Pesquisa("Pesquisa credenciado",
             Sub(tela)
                 Controle(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1
                 Dim cpf = Controle(Of MaskedTextBox)(tela, "txtCPF"), ident = Controle(Of Control)(tela, "txtIdentidade"), uf = Controle(Of PRD1LibNET.prUF)(tela, "cmbUF")
@@ -227,7 +227,7 @@ Public Class TestesCafTelas
                 Grade(tela).Rows(1).Selected = True
                 Botao(Controle(Of Control)(tela, "prLista"), "OK").PerformClick()
             End Sub)
-        Assert.That(ed, [Is].EqualTo({"Credenciado: CARLOS PEREIRA"}))
+        Assert.That(escolhido, [Is].EqualTo({"Credenciado: CARLOS PEREIRA"}))
         Pesquisa("Pesquisa despachante",
             Sub(tela)
                 Controle(Of TabControl)(tela, "TabPesquisa").SelectedIndex = 1

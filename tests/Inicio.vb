@@ -1,4 +1,4 @@
-''' <summary>Before every test: what the program's start prepares (DRALAVO.Inicio.Prepara).</summary>
+''' <summary>Once, before all the tests: what the program's start prepares (DRALAVO.Inicio.Prepara).</summary>
 <SetUpFixture>
 Public Class Inicio
     <OneTimeSetUp>

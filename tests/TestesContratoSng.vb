@@ -94,7 +94,7 @@ Public Class TestesContratoSng
         Return Achar(Of DataGridView)(frm).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(nome).Value)).ToArray()
     End Function
 
-    ''' <summary>Selects row n of the form's list and clicks the button titled botao; the messages shown.</summary>
+    ''' <summary>Selects row linha of the form's list and clicks the button titled botao; the messages shown.</summary>
     Private Shared Function Clicar(frm As Form, botao As String, Optional linha As Integer = 0) As List(Of String)
         Dim dgv = Achar(Of DataGridView)(frm)
         dgv.CurrentCell = dgv.Rows(linha).Cells(1)

@@ -170,7 +170,7 @@ Namespace Controls
                 Return If(Caixa Is Nothing, 0, Caixa.MaxLength)
             End Get
             Set(value As Integer)
-                If Caixa IsNot Nothing Then Caixa.MaxLength = If(value <= 0, 32767, value)
+                If Caixa IsNot Nothing Then Caixa.MaxLength = If(value <= 0, Short.MaxValue, value)
             End Set
         End Property
 
@@ -284,7 +284,7 @@ Namespace Controls
 
             Public Property Tamanho As Byte
                 Get
-                    Return CByte(Math.Min(MaxLength, 255))
+                    Return CByte(Math.Min(MaxLength, Byte.MaxValue))
                 End Get
                 Set(value As Byte)
                     MaxLength = value
@@ -665,7 +665,7 @@ Namespace Controls
                 End Get
                 Set(value As Boolean)
                     mEstrangeira = value
-                    Caixa.MaxLength = If(value, 32767, 7)
+                    Caixa.MaxLength = If(value, Short.MaxValue, 7)
                 End Set
             End Property
 

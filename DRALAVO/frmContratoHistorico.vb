@@ -291,7 +291,6 @@ Public Class frmContratoHistorico
             ' A unique name, so a viewer still holding an earlier PDF open does not block the
             ' reissue.
             Dim sNome As String = Modulo.PastaTemp & "Certidao" & Guid.NewGuid().ToString("N") & ".pdf"
-            If System.IO.File.Exists(sNome) Then Kill(sNome)
             FunGen.ConvertFileFromBase64(sCert.ToString, sNome)
             Using proc As New Process
                 ' Starting a .pdf path opens it through the shell's file association. Process.Start in

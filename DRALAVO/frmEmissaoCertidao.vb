@@ -62,7 +62,6 @@ Public Class frmEmissaoCertidao
             ' A unique name in the temp folder, so a viewer still holding an earlier
             ' certificate open does not block the new one.
             Dim arquivo As String = PastaTemp() & "Certidao" & Guid.NewGuid().ToString("N") & ".pdf"
-            If IO.File.Exists(arquivo) Then Kill(arquivo)
             FunGen.ConvertFileFromBase64(pdf.ToString, arquivo)
             Using processo As New Process
                 ' Opening the path hands the PDF to its associated program.

@@ -44,7 +44,6 @@ Public Class frmEmissaoSumula
         Try
             Dim pdf As String = mSumulaWs.geraSumula(contratoED.nroIntContr, prObsSumula.Text)
             Dim arquivo As String = PastaTemp() & "Sumula" & Guid.NewGuid().ToString("N") & ".pdf"
-            If IO.File.Exists(arquivo) Then Kill(arquivo)
             FunGen.ConvertFileFromBase64(pdf, arquivo)
             Using processo As New Process
                 processo.StartInfo.FileName = arquivo

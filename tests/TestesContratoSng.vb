@@ -37,7 +37,7 @@ Public Class TestesContratoSng
             Function(tp, i) <historicoContratoED>
                                 <nroIntHistorico><%= i + 1 %></nroIntHistorico><nroIntContrato>1</nroIntContrato><tpOperacao><%= tp %></tpOperacao>
                                 <placa>AAA1001</placa><nroContr>CTR-1</nroContr><codClienteInc>AGENTE</codClienteInc><codOperadorInc>7</codOperadorInc>
-                                <dthTransInc>2010-01-10T09:30:00</dthTransInc><observacao><%= "Obs " & tp %></observacao>
+                                <dthTransInc>2010-01-10T09:30:00</dthTransInc><observacao><%= "Obs " & tp %></observacao><dddAg>51</dddAg><dddFin>54</dddFin>
                                 <enderecoAgED><logradouro>Rua da Praia</logradouro></enderecoAgED><enderecoFinED><logradouro>Av. Brasil</logradouro></enderecoFinED>
                             </historicoContratoED>)
         mArquivo = IO.Path.GetTempFileName()
@@ -165,8 +165,8 @@ Public Class TestesContratoSng
         Assert.That(Coluna(hist, "colOperacao").Take(2), [Is].EqualTo({"Inclusão", "Alteração"}))
         Assert.That(Clicar(hist, "Detalhes...", 1), [Is].Empty)
         Dim det = Tela(Of frmContratoManutencao)()
-        Assert.That({"lblOperacao", "lblObsHis", "lblCliente", "prPlaca"}.Select(Function(c) Achar(Of Control)(det, c).Text),
-                    [Is].EqualTo({"Alteração", "Obs A", "AGENTE - 7", "AAA1001"}))
+        Assert.That({"lblOperacao", "lblObsHis", "lblCliente", "prPlaca", "txtDDDAgente", "txtDDDDevedor"}.Select(Function(c) Achar(Of Control)(det, c).Text),
+                    [Is].EqualTo({"Alteração", "Obs A", "AGENTE - 7", "AAA1001", "51", "54"}))
     End Sub
 
     ''' <summary>Issues the document through the form T (Certidão or Súmula) for the contract of that placa: without an
